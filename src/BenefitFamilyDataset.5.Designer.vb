@@ -1,0 +1,555 @@
+Partial Public Class BenefitFamilyDataset
+    Inherits Global.System.Data.DataSet
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Sub InitClass()
+        Me.DataSetName = "BenefitFamilyDataset"
+        Me.Prefix = ""
+        Me.Namespace = "http://tempuri.org/BenefitFamilyDataset.xsd"
+        Me.EnforceConstraints = true
+        Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+        Me.tableBenefitFamily = New BenefitFamilyDataTable()
+        MyBase.Tables.Add(Me.tableBenefitFamily)
+        Me.tableFamilyMember = New FamilyMemberDataTable()
+        MyBase.Tables.Add(Me.tableFamilyMember)
+        Me.tableFamilyClinic = New FamilyClinicDataTable()
+        MyBase.Tables.Add(Me.tableFamilyClinic)
+        Me.tableFamilyAddress = New FamilyAddressDataTable()
+        MyBase.Tables.Add(Me.tableFamilyAddress)
+        Me.tableFamilyReferral = New FamilyReferralDataTable()
+        MyBase.Tables.Add(Me.tableFamilyReferral)
+        Me.tableFamilyCarePlan = New FamilyCarePlanDataTable()
+        MyBase.Tables.Add(Me.tableFamilyCarePlan)
+        Me.tableParticipant = New ParticipantDataTable()
+        MyBase.Tables.Add(Me.tableParticipant)
+        Me.tableFI = New FIDataTable()
+        MyBase.Tables.Add(Me.tableFI)
+        Me.tablePregnancy = New PregnancyDataTable()
+        MyBase.Tables.Add(Me.tablePregnancy)
+        Me.tableBFPCContact = New BFPCContactDataTable()
+        MyBase.Tables.Add(Me.tableBFPCContact)
+        Me.tableParticipantWaitlist = New ParticipantWaitlistDataTable()
+        MyBase.Tables.Add(Me.tableParticipantWaitlist)
+        Me.tableApplication = New ApplicationDataTable()
+        MyBase.Tables.Add(Me.tableApplication)
+        Me.tableCertificationTermination = New CertificationTerminationDataTable()
+        MyBase.Tables.Add(Me.tableCertificationTermination)
+        Me.tableParticipantStatus = New ParticipantStatusDataTable()
+        MyBase.Tables.Add(Me.tableParticipantStatus)
+        Me.tableParticipantCarePlan = New ParticipantCarePlanDataTable()
+        MyBase.Tables.Add(Me.tableParticipantCarePlan)
+        Me.tableBloodWork = New BloodWorkDataTable()
+        MyBase.Tables.Add(Me.tableBloodWork)
+        Me.tableParticipantType = New ParticipantTypeDataTable()
+        MyBase.Tables.Add(Me.tableParticipantType)
+        Me.tableParticipantRetrieval = New ParticipantRetrievalDataTable()
+        MyBase.Tables.Add(Me.tableParticipantRetrieval)
+        Me.tableParticipantViolation = New ParticipantViolationDataTable()
+        MyBase.Tables.Add(Me.tableParticipantViolation)
+        Me.tableParticipantIncFamily = New ParticipantIncFamilyDataTable()
+        MyBase.Tables.Add(Me.tableParticipantIncFamily)
+        Me.tableParticipantRace = New ParticipantRaceDataTable()
+        MyBase.Tables.Add(Me.tableParticipantRace)
+        Me.tableRiskHeader = New RiskHeaderDataTable()
+        MyBase.Tables.Add(Me.tableRiskHeader)
+        Me.tableComment = New CommentDataTable()
+        MyBase.Tables.Add(Me.tableComment)
+        Me.tableBreastPump = New BreastPumpDataTable()
+        MyBase.Tables.Add(Me.tableBreastPump)
+        Me.tableSerializedInventoryItemHistory = New SerializedInventoryItemHistoryDataTable()
+        MyBase.Tables.Add(Me.tableSerializedInventoryItemHistory)
+        Me.tableBFPCDocumentation = New BFPCDocumentationDataTable()
+        MyBase.Tables.Add(Me.tableBFPCDocumentation)
+        Me.tableBFSupply = New BFSupplyDataTable()
+        MyBase.Tables.Add(Me.tableBFSupply)
+        Me.tableCompletedNtrEd = New CompletedNtrEdDataTable()
+        MyBase.Tables.Add(Me.tableCompletedNtrEd)
+        Me.tableCustomerService = New CustomerServiceDataTable()
+        MyBase.Tables.Add(Me.tableCustomerService)
+        Me.tableFCPNutritionEducation = New FCPNutritionEducationDataTable()
+        MyBase.Tables.Add(Me.tableFCPNutritionEducation)
+        Me.tableFMAlias = New FMAliasDataTable()
+        MyBase.Tables.Add(Me.tableFMAlias)
+        Me.tableIncomeFamily = New IncomeFamilyDataTable()
+        MyBase.Tables.Add(Me.tableIncomeFamily)
+        Me.tableIncomeDeterm = New IncomeDetermDataTable()
+        MyBase.Tables.Add(Me.tableIncomeDeterm)
+        Me.tableIncomeDetermDetail = New IncomeDetermDetailDataTable()
+        MyBase.Tables.Add(Me.tableIncomeDetermDetail)
+        Me.tableInfantBorn = New InfantBornDataTable()
+        MyBase.Tables.Add(Me.tableInfantBorn)
+        Me.tableMotorVoter = New MotorVoterDataTable()
+        MyBase.Tables.Add(Me.tableMotorVoter)
+        Me.tableParticipantBenefitRestriction = New ParticipantBenefitRestrictionDataTable()
+        MyBase.Tables.Add(Me.tableParticipantBenefitRestriction)
+        Me.tableParticipantCounselingPoint = New ParticipantCounselingPointDataTable()
+        MyBase.Tables.Add(Me.tableParticipantCounselingPoint)
+        Me.tableParticipantHearing = New ParticipantHearingDataTable()
+        MyBase.Tables.Add(Me.tableParticipantHearing)
+        Me.tableParticipantPamphlet = New ParticipantPamphletDataTable()
+        MyBase.Tables.Add(Me.tableParticipantPamphlet)
+        Me.tableParticipantReferral = New ParticipantReferralDataTable()
+        MyBase.Tables.Add(Me.tableParticipantReferral)
+        Me.tableParticipantRX = New ParticipantRXDataTable()
+        MyBase.Tables.Add(Me.tableParticipantRX)
+        Me.tableParticipantSanction = New ParticipantSanctionDataTable()
+        MyBase.Tables.Add(Me.tableParticipantSanction)
+        Me.tableProxyEndorserApproval = New ProxyEndorserApprovalDataTable()
+        MyBase.Tables.Add(Me.tableProxyEndorserApproval)
+        Me.tableRiskDet = New RiskDetDataTable()
+        MyBase.Tables.Add(Me.tableRiskDet)
+        Me.tableAdjunctEligibility = New AdjunctEligibilityDataTable()
+        MyBase.Tables.Add(Me.tableAdjunctEligibility)
+        Me.tableParticipantIdentity = New ParticipantIdentityDataTable()
+        MyBase.Tables.Add(Me.tableParticipantIdentity)
+        Me.tableParticipantProgram = New ParticipantProgramDataTable()
+        MyBase.Tables.Add(Me.tableParticipantProgram)
+        Me.tablePregnantInterviewRisk = New PregnantInterviewRiskDataTable()
+        MyBase.Tables.Add(Me.tablePregnantInterviewRisk)
+        Me.tablePPBFInterviewRisk = New PPBFInterviewRiskDataTable()
+        MyBase.Tables.Add(Me.tablePPBFInterviewRisk)
+        Me.tableChildInterviewRisk = New ChildInterviewRiskDataTable()
+        MyBase.Tables.Add(Me.tableChildInterviewRisk)
+        Me.tableInfantInterviewRisk = New InfantInterviewRiskDataTable()
+        MyBase.Tables.Add(Me.tableInfantInterviewRisk)
+        Me.tableReturnedFormula = New ReturnedFormulaDataTable()
+        MyBase.Tables.Add(Me.tableReturnedFormula)
+        Me.tableSRxContents = New SRxContentsDataTable()
+        MyBase.Tables.Add(Me.tableSRxContents)
+        Me.tableStateRx = New StateRxDataTable()
+        MyBase.Tables.Add(Me.tableStateRx)
+        Me.tableParticipantEBTIssuance = New ParticipantEBTIssuanceDataTable()
+        MyBase.Tables.Add(Me.tableParticipantEBTIssuance)
+        Me.tableParticipantSurvey = New ParticipantSurveyDataTable()
+        MyBase.Tables.Add(Me.tableParticipantSurvey)
+        Me.tableParticipantResponse = New ParticipantResponseDataTable()
+        MyBase.Tables.Add(Me.tableParticipantResponse)
+        Me.tableFIPeerGroupPrice = New FIPeerGroupPriceDataTable()
+        MyBase.Tables.Add(Me.tableFIPeerGroupPrice)
+        Me.tableMFIGrouping = New MFIGroupingDataTable()
+        MyBase.Tables.Add(Me.tableMFIGrouping)
+        Me.tableEBTCard = New EBTCardDataTable()
+        MyBase.Tables.Add(Me.tableEBTCard)
+        Me.tableEBTIssuance = New EBTIssuanceDataTable()
+        MyBase.Tables.Add(Me.tableEBTIssuance)
+        Me.tableEBTCardTransaction = New EBTCardTransactionDataTable()
+        MyBase.Tables.Add(Me.tableEBTCardTransaction)
+        Me.tableEBTIssuedFood = New EBTIssuedFoodDataTable()
+        MyBase.Tables.Add(Me.tableEBTIssuedFood)
+        Me.tableFMCheckBook = New FMCheckBookDataTable()
+        MyBase.Tables.Add(Me.tableFMCheckBook)
+        Me.tableFMCheckBookDetail = New FMCheckBookDetailDataTable()
+        MyBase.Tables.Add(Me.tableFMCheckBookDetail)
+        Me.tableAppointmentParticipant = New AppointmentParticipantDataTable()
+        MyBase.Tables.Add(Me.tableAppointmentParticipant)
+        Me.tableEBTAdjustmentTransaction = New EBTAdjustmentTransactionDataTable()
+        MyBase.Tables.Add(Me.tableEBTAdjustmentTransaction)
+        Me.tableEBTAdjustmentFood = New EBTAdjustmentFoodDataTable()
+        MyBase.Tables.Add(Me.tableEBTAdjustmentFood)
+        Me.tableMedicalDocumentation = New MedicalDocumentationDataTable()
+        MyBase.Tables.Add(Me.tableMedicalDocumentation)
+        Me.tableStateFI = New StateFIDataTable()
+        MyBase.Tables.Add(Me.tableStateFI)
+        Me.tableSFIContents = New SFIContentsDataTable()
+        MyBase.Tables.Add(Me.tableSFIContents)
+        Me.tableAnthro = New AnthroDataTable()
+        MyBase.Tables.Add(Me.tableAnthro)
+        Me.tableCertificationSnapshot = New CertificationSnapshotDataTable()
+        MyBase.Tables.Add(Me.tableCertificationSnapshot)
+        Me.tableInterviewChild = New InterviewChildDataTable()
+        MyBase.Tables.Add(Me.tableInterviewChild)
+        Me.tableInterviewInfant = New InterviewInfantDataTable()
+        MyBase.Tables.Add(Me.tableInterviewInfant)
+        Me.tableInterviewPPBF = New InterviewPPBFDataTable()
+        MyBase.Tables.Add(Me.tableInterviewPPBF)
+        Me.tableInterviewPregnant = New InterviewPregnantDataTable()
+        MyBase.Tables.Add(Me.tableInterviewPregnant)
+        Me.tableParticipantRxProdContainer = New ParticipantRxProdContainerDataTable()
+        MyBase.Tables.Add(Me.tableParticipantRxProdContainer)
+        Me.tableCertification = New CertificationDataTable()
+        MyBase.Tables.Add(Me.tableCertification)
+        Me.tableAppointmentHistoryReadOnly = New AppointmentHistoryReadOnlyDataTable()
+        MyBase.Tables.Add(Me.tableAppointmentHistoryReadOnly)
+        Me.tableFIFoodItem = New FIFoodItemDataTable()
+        MyBase.Tables.Add(Me.tableFIFoodItem)
+        Me.tableARFE2 = New ARFE2DataTable()
+        MyBase.Tables.Add(Me.tableARFE2)
+        Me.tableARFD4 = New ARFD4DataTable()
+        MyBase.Tables.Add(Me.tableARFD4)
+        Me.tableEBTRemoteIssuedFood = New EBTRemoteIssuedFoodDataTable()
+        MyBase.Tables.Add(Me.tableEBTRemoteIssuedFood)
+        Me.tableResidency = New ResidencyDataTable()
+        MyBase.Tables.Add(Me.tableResidency)
+        Me.tableEBTRemoteIssuance = New EBTRemoteIssuanceDataTable()
+        MyBase.Tables.Add(Me.tableEBTRemoteIssuance)
+        Me.tableEUIssuanceRemoved = New EUIssuanceRemovedDataTable()
+        MyBase.Tables.Add(Me.tableEUIssuanceRemoved)
+        Me.tableSignatureImage = New SignatureImageDataTable()
+        MyBase.Tables.Add(Me.tableSignatureImage)
+        Me.tableAppointment = New AppointmentDataTable()
+        MyBase.Tables.Add(Me.tableAppointment)
+        Me.tableEBTUniqueIssuance = New EBTUniqueIssuanceDataTable()
+        MyBase.Tables.Add(Me.tableEBTUniqueIssuance)
+        Me.tableParticipantEBTIssueFood = New ParticipantEBTIssueFoodDataTable()
+        MyBase.Tables.Add(Me.tableParticipantEBTIssueFood)
+        Me.tableSFIFoodItem = New SFIFoodItemDataTable()
+        MyBase.Tables.Add(Me.tableSFIFoodItem)
+        Me.tableScannedDocument = New ScannedDocumentDataTable()
+        MyBase.Tables.Add(Me.tableScannedDocument)
+        Me.tableParticipantScannedDocument = New ParticipantScannedDocumentDataTable()
+        MyBase.Tables.Add(Me.tableParticipantScannedDocument)
+        Me.tableEBTUndistributedFood = New EBTUndistributedFoodDataTable()
+        MyBase.Tables.Add(Me.tableEBTUndistributedFood)
+        Me.tableBreastfeeding = New BreastfeedingDataTable()
+        MyBase.Tables.Add(Me.tableBreastfeeding)
+        Dim fkc As Global.System.Data.ForeignKeyConstraint
+        fkc = New Global.System.Data.ForeignKeyConstraint("FK_AdjunctEligibility_IncomeDeterm", New Global.System.Data.DataColumn() {Me.tableIncomeDeterm.IDColumn}, New Global.System.Data.DataColumn() {Me.tableAdjunctEligibility.IncD_IDColumn})
+        Me.tableAdjunctEligibility.Constraints.Add(fkc)
+        fkc.AcceptRejectRule = Global.System.Data.AcceptRejectRule.None
+        fkc.DeleteRule = Global.System.Data.Rule.Cascade
+        fkc.UpdateRule = Global.System.Data.Rule.None
+        fkc = New Global.System.Data.ForeignKeyConstraint("FK_SignatureImage_FamilyMember", New Global.System.Data.DataColumn() {Me.tableFamilyMember.IDColumn}, New Global.System.Data.DataColumn() {Me.tableSignatureImage.FMem_IDColumn})
+        Me.tableSignatureImage.Constraints.Add(fkc)
+        fkc.AcceptRejectRule = Global.System.Data.AcceptRejectRule.None
+        fkc.DeleteRule = Global.System.Data.Rule.SetNull
+        fkc.UpdateRule = Global.System.Data.Rule.None
+        Me.relationFK_AdjunctEligibility_IncomeDeterm = New Global.System.Data.DataRelation("FK_AdjunctEligibility_IncomeDeterm", New Global.System.Data.DataColumn() {Me.tableIncomeDeterm.IDColumn}, New Global.System.Data.DataColumn() {Me.tableAdjunctEligibility.IncD_IDColumn}, false)
+        Me.Relations.Add(Me.relationFK_AdjunctEligibility_IncomeDeterm)
+        Me.relationFK_SignatureImage_FamilyMember = New Global.System.Data.DataRelation("FK_SignatureImage_FamilyMember", New Global.System.Data.DataColumn() {Me.tableFamilyMember.IDColumn}, New Global.System.Data.DataColumn() {Me.tableSignatureImage.FMem_IDColumn}, false)
+        Me.Relations.Add(Me.relationFK_SignatureImage_FamilyMember)
+        Me.relationBenefitFam_FamilyClinic_FK1 = New Global.System.Data.DataRelation("BenefitFam_FamilyClinic_FK1", New Global.System.Data.DataColumn() {Me.tableBenefitFamily.IDColumn}, New Global.System.Data.DataColumn() {Me.tableFamilyClinic.BFam_IDColumn}, false)
+        Me.relationBenefitFam_FamilyClinic_FK1.Nested = true
+        Me.Relations.Add(Me.relationBenefitFam_FamilyClinic_FK1)
+        Me.relationFK_FamilyReferral_BenefitFam = New Global.System.Data.DataRelation("FK_FamilyReferral_BenefitFam", New Global.System.Data.DataColumn() {Me.tableBenefitFamily.IDColumn}, New Global.System.Data.DataColumn() {Me.tableFamilyReferral.BFam_IDColumn}, false)
+        Me.relationFK_FamilyReferral_BenefitFam.Nested = true
+        Me.Relations.Add(Me.relationFK_FamilyReferral_BenefitFam)
+        Me.relationFK_BenefitFam_FamilyAddr = New Global.System.Data.DataRelation("FK_BenefitFam_FamilyAddr", New Global.System.Data.DataColumn() {Me.tableBenefitFamily.IDColumn}, New Global.System.Data.DataColumn() {Me.tableFamilyAddress.BFam_IDColumn}, false)
+        Me.relationFK_BenefitFam_FamilyAddr.Nested = true
+        Me.Relations.Add(Me.relationFK_BenefitFam_FamilyAddr)
+        Me.relationFK_BenefitFamily_FamilyCarePlan = New Global.System.Data.DataRelation("FK_BenefitFamily_FamilyCarePlan", New Global.System.Data.DataColumn() {Me.tableBenefitFamily.IDColumn}, New Global.System.Data.DataColumn() {Me.tableFamilyCarePlan.BFam_IDColumn}, false)
+        Me.relationFK_BenefitFamily_FamilyCarePlan.Nested = true
+        Me.Relations.Add(Me.relationFK_BenefitFamily_FamilyCarePlan)
+        Me.relationFK_Application_PartStatus = New Global.System.Data.DataRelation("FK_Application_PartStatus", New Global.System.Data.DataColumn() {Me.tableApplication.IDColumn}, New Global.System.Data.DataColumn() {Me.tableParticipantStatus.App_IDColumn}, false)
+        Me.relationFK_Application_PartStatus.Nested = true
+        Me.Relations.Add(Me.relationFK_Application_PartStatus)
+        Me.relationCertification_CertTermination_FK1 = New Global.System.Data.DataRelation("Certification_CertTermination_FK1", New Global.System.Data.DataColumn() {Me.tableCertification.IDColumn}, New Global.System.Data.DataColumn() {Me.tableCertificationTermination.Cert_IDColumn}, false)
+        Me.relationCertification_CertTermination_FK1.Nested = true
+        Me.Relations.Add(Me.relationCertification_CertTermination_FK1)
+        Me.relationApplication_Certification_FK1 = New Global.System.Data.DataRelation("Application_Certification_FK1", New Global.System.Data.DataColumn() {Me.tableApplication.IDColumn}, New Global.System.Data.DataColumn() {Me.tableCertification.App_IDColumn}, false)
+        Me.relationApplication_Certification_FK1.Nested = true
+        Me.Relations.Add(Me.relationApplication_Certification_FK1)
+        Me.relationParticipant_Application_FK1 = New Global.System.Data.DataRelation("Participant_Application_FK1", New Global.System.Data.DataColumn() {Me.tableParticipant.IDColumn}, New Global.System.Data.DataColumn() {Me.tableApplication.Part_IDColumn}, false)
+        Me.relationParticipant_Application_FK1.Nested = true
+        Me.Relations.Add(Me.relationParticipant_Application_FK1)
+        Me.relationFK_Participant_BloodWork = New Global.System.Data.DataRelation("FK_Participant_BloodWork", New Global.System.Data.DataColumn() {Me.tableParticipant.IDColumn}, New Global.System.Data.DataColumn() {Me.tableBloodWork.Part_IDColumn}, false)
+        Me.relationFK_Participant_BloodWork.Nested = true
+        Me.Relations.Add(Me.relationFK_Participant_BloodWork)
+        Me.relationRiskHeader_RiskDet = New Global.System.Data.DataRelation("RiskHeader_RiskDet", New Global.System.Data.DataColumn() {Me.tableRiskHeader.IDColumn}, New Global.System.Data.DataColumn() {Me.tableRiskDet.RskH_IDColumn}, false)
+        Me.relationRiskHeader_RiskDet.Nested = true
+        Me.Relations.Add(Me.relationRiskHeader_RiskDet)
+        Me.relationFK_RiskHeader_Participant = New Global.System.Data.DataRelation("FK_RiskHeader_Participant", New Global.System.Data.DataColumn() {Me.tableParticipant.IDColumn}, New Global.System.Data.DataColumn() {Me.tableRiskHeader.Part_IDColumn}, false)
+        Me.relationFK_RiskHeader_Participant.Nested = true
+        Me.Relations.Add(Me.relationFK_RiskHeader_Participant)
+        Me.relationFK_ParticipantViolation_Participant = New Global.System.Data.DataRelation("FK_ParticipantViolation_Participant", New Global.System.Data.DataColumn() {Me.tableParticipant.IDColumn}, New Global.System.Data.DataColumn() {Me.tableParticipantViolation.Part_IDColumn}, false)
+        Me.relationFK_ParticipantViolation_Participant.Nested = true
+        Me.Relations.Add(Me.relationFK_ParticipantViolation_Participant)
+        Me.relationFK_PartType_Participant = New Global.System.Data.DataRelation("FK_PartType_Participant", New Global.System.Data.DataColumn() {Me.tableParticipant.IDColumn}, New Global.System.Data.DataColumn() {Me.tableParticipantType.Part_IDColumn}, false)
+        Me.relationFK_PartType_Participant.Nested = true
+        Me.Relations.Add(Me.relationFK_PartType_Participant)
+        Me.relationFK_Participant_Comment = New Global.System.Data.DataRelation("FK_Participant_Comment", New Global.System.Data.DataColumn() {Me.tableParticipant.IDColumn}, New Global.System.Data.DataColumn() {Me.tableComment.Part_IDColumn}, false)
+        Me.relationFK_Participant_Comment.Nested = true
+        Me.Relations.Add(Me.relationFK_Participant_Comment)
+        Me.relationFK_ParticipantRetrieval_Participant = New Global.System.Data.DataRelation("FK_ParticipantRetrieval_Participant", New Global.System.Data.DataColumn() {Me.tableParticipant.IDColumn}, New Global.System.Data.DataColumn() {Me.tableParticipantRetrieval.Part_IDColumn}, false)
+        Me.relationFK_ParticipantRetrieval_Participant.Nested = true
+        Me.Relations.Add(Me.relationFK_ParticipantRetrieval_Participant)
+        Me.relationFK_Participant_Race = New Global.System.Data.DataRelation("FK_Participant_Race", New Global.System.Data.DataColumn() {Me.tableParticipant.IDColumn}, New Global.System.Data.DataColumn() {Me.tableParticipantRace.Part_IDColumn}, false)
+        Me.relationFK_Participant_Race.Nested = true
+        Me.Relations.Add(Me.relationFK_Participant_Race)
+        Me.relationFK_Participant_ParticipantWaitlist = New Global.System.Data.DataRelation("FK_Participant_ParticipantWaitlist", New Global.System.Data.DataColumn() {Me.tableParticipant.IDColumn}, New Global.System.Data.DataColumn() {Me.tableParticipantWaitlist.Part_IDColumn}, false)
+        Me.relationFK_Participant_ParticipantWaitlist.Nested = true
+        Me.Relations.Add(Me.relationFK_Participant_ParticipantWaitlist)
+        Me.relationFK_ParticipantIncFamily_Participant = New Global.System.Data.DataRelation("FK_ParticipantIncFamily_Participant", New Global.System.Data.DataColumn() {Me.tableParticipant.IDColumn}, New Global.System.Data.DataColumn() {Me.tableParticipantIncFamily.Part_IDColumn}, false)
+        Me.relationFK_ParticipantIncFamily_Participant.Nested = true
+        Me.Relations.Add(Me.relationFK_ParticipantIncFamily_Participant)
+        Me.relationFK_FIPeerGroupPrice_FI = New Global.System.Data.DataRelation("FK_FIPeerGroupPrice_FI", New Global.System.Data.DataColumn() {Me.tableFI.IDColumn}, New Global.System.Data.DataColumn() {Me.tableFIPeerGroupPrice.FI_IDColumn}, false)
+        Me.relationFK_FIPeerGroupPrice_FI.Nested = true
+        Me.Relations.Add(Me.relationFK_FIPeerGroupPrice_FI)
+        Me.relationFK_MFIGrouping_FI = New Global.System.Data.DataRelation("FK_MFIGrouping_FI", New Global.System.Data.DataColumn() {Me.tableFI.IDColumn}, New Global.System.Data.DataColumn() {Me.tableMFIGrouping.FI_IDColumn}, false)
+        Me.relationFK_MFIGrouping_FI.Nested = true
+        Me.Relations.Add(Me.relationFK_MFIGrouping_FI)
+        Me.relationFI_Participant_FI = New Global.System.Data.DataRelation("FI_Participant_FI", New Global.System.Data.DataColumn() {Me.tableParticipant.IDColumn}, New Global.System.Data.DataColumn() {Me.tableFI.Part_IDColumn}, false)
+        Me.relationFI_Participant_FI.Nested = true
+        Me.Relations.Add(Me.relationFI_Participant_FI)
+        Me.relationFK_ParticipantCarePlan_Participant = New Global.System.Data.DataRelation("FK_ParticipantCarePlan_Participant", New Global.System.Data.DataColumn() {Me.tableParticipant.IDColumn}, New Global.System.Data.DataColumn() {Me.tableParticipantCarePlan.Part_IDColumn}, false)
+        Me.relationFK_ParticipantCarePlan_Participant.Nested = true
+        Me.Relations.Add(Me.relationFK_ParticipantCarePlan_Participant)
+        Me.relationBFPCContact_BFPCDocumentation = New Global.System.Data.DataRelation("BFPCContact_BFPCDocumentation", New Global.System.Data.DataColumn() {Me.tableBFPCContact.IDColumn}, New Global.System.Data.DataColumn() {Me.tableBFPCDocumentation.BFPCC_IDColumn}, false)
+        Me.relationBFPCContact_BFPCDocumentation.Nested = true
+        Me.Relations.Add(Me.relationBFPCContact_BFPCDocumentation)
+        Me.relationFK_Pregnancy_BFPCContact = New Global.System.Data.DataRelation("FK_Pregnancy_BFPCContact", New Global.System.Data.DataColumn() {Me.tablePregnancy.IDColumn}, New Global.System.Data.DataColumn() {Me.tableBFPCContact.Preg_IDColumn}, false)
+        Me.relationFK_Pregnancy_BFPCContact.Nested = true
+        Me.Relations.Add(Me.relationFK_Pregnancy_BFPCContact)
+        Me.relationBreastPump_BFSupply = New Global.System.Data.DataRelation("BreastPump_BFSupply", New Global.System.Data.DataColumn() {Me.tableBreastPump.IDColumn}, New Global.System.Data.DataColumn() {Me.tableBFSupply.BP_IDColumn}, false)
+        Me.relationBreastPump_BFSupply.Nested = true
+        Me.Relations.Add(Me.relationBreastPump_BFSupply)
+        Me.relationPregnancy_BreastPump = New Global.System.Data.DataRelation("Pregnancy_BreastPump", New Global.System.Data.DataColumn() {Me.tablePregnancy.IDColumn}, New Global.System.Data.DataColumn() {Me.tableBreastPump.Preg_IDColumn}, false)
+        Me.relationPregnancy_BreastPump.Nested = true
+        Me.Relations.Add(Me.relationPregnancy_BreastPump)
+        Me.relationPregnancy_InfantBorn = New Global.System.Data.DataRelation("Pregnancy_InfantBorn", New Global.System.Data.DataColumn() {Me.tablePregnancy.IDColumn}, New Global.System.Data.DataColumn() {Me.tableInfantBorn.Preg_IDColumn}, false)
+        Me.relationPregnancy_InfantBorn.Nested = true
+        Me.Relations.Add(Me.relationPregnancy_InfantBorn)
+        Me.relationFK_Participant_Pregnancy = New Global.System.Data.DataRelation("FK_Participant_Pregnancy", New Global.System.Data.DataColumn() {Me.tableParticipant.IDColumn}, New Global.System.Data.DataColumn() {Me.tablePregnancy.Part_IDColumn}, false)
+        Me.relationFK_Participant_Pregnancy.Nested = true
+        Me.Relations.Add(Me.relationFK_Participant_Pregnancy)
+        Me.relationFK_CompletedNtrEd_ParticipantCounselingPoint = New Global.System.Data.DataRelation("FK_CompletedNtrEd_ParticipantCounselingPoint", New Global.System.Data.DataColumn() {Me.tableCompletedNtrEd.IDColumn}, New Global.System.Data.DataColumn() {Me.tableParticipantCounselingPoint.CNE_IDColumn}, false)
+        Me.relationFK_CompletedNtrEd_ParticipantCounselingPoint.Nested = true
+        Me.Relations.Add(Me.relationFK_CompletedNtrEd_ParticipantCounselingPoint)
+        Me.relationFK_CompletedNtrEd_ParticipantPamphlet = New Global.System.Data.DataRelation("FK_CompletedNtrEd_ParticipantPamphlet", New Global.System.Data.DataColumn() {Me.tableCompletedNtrEd.IDColumn}, New Global.System.Data.DataColumn() {Me.tableParticipantPamphlet.CNE_IDColumn}, false)
+        Me.relationFK_CompletedNtrEd_ParticipantPamphlet.Nested = true
+        Me.Relations.Add(Me.relationFK_CompletedNtrEd_ParticipantPamphlet)
+        Me.relationParticipant_CompletedNtrEd = New Global.System.Data.DataRelation("Participant_CompletedNtrEd", New Global.System.Data.DataColumn() {Me.tableParticipant.IDColumn}, New Global.System.Data.DataColumn() {Me.tableCompletedNtrEd.Part_IDColumn}, false)
+        Me.relationParticipant_CompletedNtrEd.Nested = true
+        Me.Relations.Add(Me.relationParticipant_CompletedNtrEd)
+        Me.relationParticipant_FCPNutritionEducation = New Global.System.Data.DataRelation("Participant_FCPNutritionEducation", New Global.System.Data.DataColumn() {Me.tableParticipant.IDColumn}, New Global.System.Data.DataColumn() {Me.tableFCPNutritionEducation.Part_IDColumn}, false)
+        Me.relationParticipant_FCPNutritionEducation.Nested = true
+        Me.Relations.Add(Me.relationParticipant_FCPNutritionEducation)
+        Me.relationParticipant_ParticipantBenefitRestriction = New Global.System.Data.DataRelation("Participant_ParticipantBenefitRestriction", New Global.System.Data.DataColumn() {Me.tableParticipant.IDColumn}, New Global.System.Data.DataColumn() {Me.tableParticipantBenefitRestriction.Part_IDColumn}, false)
+        Me.relationParticipant_ParticipantBenefitRestriction.Nested = true
+        Me.Relations.Add(Me.relationParticipant_ParticipantBenefitRestriction)
+        Me.relationParticipant_ParticipantHearing = New Global.System.Data.DataRelation("Participant_ParticipantHearing", New Global.System.Data.DataColumn() {Me.tableParticipant.IDColumn}, New Global.System.Data.DataColumn() {Me.tableParticipantHearing.Part_IDColumn}, false)
+        Me.relationParticipant_ParticipantHearing.Nested = true
+        Me.Relations.Add(Me.relationParticipant_ParticipantHearing)
+        Me.relationParticipant_ParticipantReferral = New Global.System.Data.DataRelation("Participant_ParticipantReferral", New Global.System.Data.DataColumn() {Me.tableParticipant.IDColumn}, New Global.System.Data.DataColumn() {Me.tableParticipantReferral.Part_IDColumn}, false)
+        Me.relationParticipant_ParticipantReferral.Nested = true
+        Me.Relations.Add(Me.relationParticipant_ParticipantReferral)
+        Me.relationFK_MedicalDocumentation_ParticipantRx = New Global.System.Data.DataRelation("FK_MedicalDocumentation_ParticipantRx", New Global.System.Data.DataColumn() {Me.tableParticipantRX.IDColumn}, New Global.System.Data.DataColumn() {Me.tableMedicalDocumentation.PRx_IDColumn}, false)
+        Me.relationFK_MedicalDocumentation_ParticipantRx.Nested = true
+        Me.Relations.Add(Me.relationFK_MedicalDocumentation_ParticipantRx)
+        Me.relationFK_ParticipantRxProdContainer_ParticipantRx = New Global.System.Data.DataRelation("FK_ParticipantRxProdContainer_ParticipantRx", New Global.System.Data.DataColumn() {Me.tableParticipantRX.IDColumn}, New Global.System.Data.DataColumn() {Me.tableParticipantRxProdContainer.PRx_IDColumn}, false)
+        Me.relationFK_ParticipantRxProdContainer_ParticipantRx.Nested = true
+        Me.Relations.Add(Me.relationFK_ParticipantRxProdContainer_ParticipantRx)
+        Me.relationParticipant_ParticipantRX = New Global.System.Data.DataRelation("Participant_ParticipantRX", New Global.System.Data.DataColumn() {Me.tableParticipant.IDColumn}, New Global.System.Data.DataColumn() {Me.tableParticipantRX.Part_IDColumn}, false)
+        Me.relationParticipant_ParticipantRX.Nested = true
+        Me.Relations.Add(Me.relationParticipant_ParticipantRX)
+        Me.relationParticipant_ParticipantSanction = New Global.System.Data.DataRelation("Participant_ParticipantSanction", New Global.System.Data.DataColumn() {Me.tableParticipant.IDColumn}, New Global.System.Data.DataColumn() {Me.tableParticipantSanction.Part_IDColumn}, false)
+        Me.relationParticipant_ParticipantSanction.Nested = true
+        Me.Relations.Add(Me.relationParticipant_ParticipantSanction)
+        Me.relationParticipant_SerializedInventoryItemHistory = New Global.System.Data.DataRelation("Participant_SerializedInventoryItemHistory", New Global.System.Data.DataColumn() {Me.tableParticipant.IDColumn}, New Global.System.Data.DataColumn() {Me.tableSerializedInventoryItemHistory.Part_IDColumn}, false)
+        Me.relationParticipant_SerializedInventoryItemHistory.Nested = true
+        Me.Relations.Add(Me.relationParticipant_SerializedInventoryItemHistory)
+        Me.relationParticipant_AdjunctEligibility = New Global.System.Data.DataRelation("Participant_AdjunctEligibility", New Global.System.Data.DataColumn() {Me.tableParticipant.IDColumn}, New Global.System.Data.DataColumn() {Me.tableAdjunctEligibility.Part_IDColumn}, false)
+        Me.relationParticipant_AdjunctEligibility.Nested = true
+        Me.Relations.Add(Me.relationParticipant_AdjunctEligibility)
+        Me.relationFK_ParticipantProgram_ParticipantIdentity = New Global.System.Data.DataRelation("FK_ParticipantProgram_ParticipantIdentity", New Global.System.Data.DataColumn() {Me.tableParticipantIdentity.IDColumn}, New Global.System.Data.DataColumn() {Me.tableParticipantProgram.PI_IDColumn}, false)
+        Me.relationFK_ParticipantProgram_ParticipantIdentity.Nested = true
+        Me.Relations.Add(Me.relationFK_ParticipantProgram_ParticipantIdentity)
+        Me.relationParticipant_ParticipantIdentity = New Global.System.Data.DataRelation("Participant_ParticipantIdentity", New Global.System.Data.DataColumn() {Me.tableParticipant.IDColumn}, New Global.System.Data.DataColumn() {Me.tableParticipantIdentity.Part_IDColumn}, false)
+        Me.relationParticipant_ParticipantIdentity.Nested = true
+        Me.Relations.Add(Me.relationParticipant_ParticipantIdentity)
+        Me.relationFK_ReturnedFood_Participant = New Global.System.Data.DataRelation("FK_ReturnedFood_Participant", New Global.System.Data.DataColumn() {Me.tableParticipant.IDColumn}, New Global.System.Data.DataColumn() {Me.tableReturnedFormula.Part_IDColumn}, false)
+        Me.relationFK_ReturnedFood_Participant.Nested = true
+        Me.Relations.Add(Me.relationFK_ReturnedFood_Participant)
+        Me.relationFK_ParticipantEBTIssueFood_ParticipantEBTIssuance = New Global.System.Data.DataRelation("FK_ParticipantEBTIssueFood_ParticipantEBTIssuance", New Global.System.Data.DataColumn() {Me.tableParticipantEBTIssuance.IDColumn}, New Global.System.Data.DataColumn() {Me.tableParticipantEBTIssueFood.PEBTI_IDColumn}, false)
+        Me.relationFK_ParticipantEBTIssueFood_ParticipantEBTIssuance.Nested = true
+        Me.Relations.Add(Me.relationFK_ParticipantEBTIssueFood_ParticipantEBTIssuance)
+        Me.relationParticipantEBTIssuance_Participant = New Global.System.Data.DataRelation("ParticipantEBTIssuance_Participant", New Global.System.Data.DataColumn() {Me.tableParticipant.IDColumn}, New Global.System.Data.DataColumn() {Me.tableParticipantEBTIssuance.Part_IDColumn}, false)
+        Me.relationParticipantEBTIssuance_Participant.Nested = true
+        Me.Relations.Add(Me.relationParticipantEBTIssuance_Participant)
+        Me.relationFK_PartSurvey_RartRsp = New Global.System.Data.DataRelation("FK_PartSurvey_RartRsp", New Global.System.Data.DataColumn() {Me.tableParticipantSurvey.IDColumn}, New Global.System.Data.DataColumn() {Me.tableParticipantResponse.PSur_IDColumn}, false)
+        Me.relationFK_PartSurvey_RartRsp.Nested = true
+        Me.Relations.Add(Me.relationFK_PartSurvey_RartRsp)
+        Me.relationFK_Participant_PartSurvey = New Global.System.Data.DataRelation("FK_Participant_PartSurvey", New Global.System.Data.DataColumn() {Me.tableParticipant.IDColumn}, New Global.System.Data.DataColumn() {Me.tableParticipantSurvey.Part_IDColumn}, false)
+        Me.relationFK_Participant_PartSurvey.Nested = true
+        Me.Relations.Add(Me.relationFK_Participant_PartSurvey)
+        Me.relationFK_FMCheckBookDetail_FMCheckBook = New Global.System.Data.DataRelation("FK_FMCheckBookDetail_FMCheckBook", New Global.System.Data.DataColumn() {Me.tableFMCheckBook.IDColumn}, New Global.System.Data.DataColumn() {Me.tableFMCheckBookDetail.FMCB_IDColumn}, false)
+        Me.relationFK_FMCheckBookDetail_FMCheckBook.Nested = true
+        Me.Relations.Add(Me.relationFK_FMCheckBookDetail_FMCheckBook)
+        Me.relationFK_FMCheckBook_Participant = New Global.System.Data.DataRelation("FK_FMCheckBook_Participant", New Global.System.Data.DataColumn() {Me.tableParticipant.IDColumn}, New Global.System.Data.DataColumn() {Me.tableFMCheckBook.Part_IDColumn}, false)
+        Me.relationFK_FMCheckBook_Participant.Nested = true
+        Me.Relations.Add(Me.relationFK_FMCheckBook_Participant)
+        Me.relationFK_Participant_Anthro = New Global.System.Data.DataRelation("FK_Participant_Anthro", New Global.System.Data.DataColumn() {Me.tableParticipant.IDColumn}, New Global.System.Data.DataColumn() {Me.tableAnthro.Part_IDColumn}, false)
+        Me.relationFK_Participant_Anthro.Nested = true
+        Me.Relations.Add(Me.relationFK_Participant_Anthro)
+        Me.relationFK_ChildInterviewRisk_ChildInterview = New Global.System.Data.DataRelation("FK_ChildInterviewRisk_ChildInterview", New Global.System.Data.DataColumn() {Me.tableInterviewChild.IDColumn}, New Global.System.Data.DataColumn() {Me.tableChildInterviewRisk.IC_IDColumn}, false)
+        Me.relationFK_ChildInterviewRisk_ChildInterview.Nested = true
+        Me.Relations.Add(Me.relationFK_ChildInterviewRisk_ChildInterview)
+        Me.relationFK_InterviewChild_Participant = New Global.System.Data.DataRelation("FK_InterviewChild_Participant", New Global.System.Data.DataColumn() {Me.tableParticipant.IDColumn}, New Global.System.Data.DataColumn() {Me.tableInterviewChild.Part_IDColumn}, false)
+        Me.relationFK_InterviewChild_Participant.Nested = true
+        Me.Relations.Add(Me.relationFK_InterviewChild_Participant)
+        Me.relationFK_InfantInterviewRisk_InfantInterview = New Global.System.Data.DataRelation("FK_InfantInterviewRisk_InfantInterview", New Global.System.Data.DataColumn() {Me.tableInterviewInfant.IDColumn}, New Global.System.Data.DataColumn() {Me.tableInfantInterviewRisk.II_IDColumn}, false)
+        Me.relationFK_InfantInterviewRisk_InfantInterview.Nested = true
+        Me.Relations.Add(Me.relationFK_InfantInterviewRisk_InfantInterview)
+        Me.relationFK_InterviewInfant_Participant = New Global.System.Data.DataRelation("FK_InterviewInfant_Participant", New Global.System.Data.DataColumn() {Me.tableParticipant.IDColumn}, New Global.System.Data.DataColumn() {Me.tableInterviewInfant.Part_IDColumn}, false)
+        Me.relationFK_InterviewInfant_Participant.Nested = true
+        Me.Relations.Add(Me.relationFK_InterviewInfant_Participant)
+        Me.relationFK_PPBFInterviewRisk_PPBFInterview = New Global.System.Data.DataRelation("FK_PPBFInterviewRisk_PPBFInterview", New Global.System.Data.DataColumn() {Me.tableInterviewPPBF.IDColumn}, New Global.System.Data.DataColumn() {Me.tablePPBFInterviewRisk.IPPBF_IDColumn}, false)
+        Me.relationFK_PPBFInterviewRisk_PPBFInterview.Nested = true
+        Me.Relations.Add(Me.relationFK_PPBFInterviewRisk_PPBFInterview)
+        Me.relationFK_InterviewPPBF_Participant = New Global.System.Data.DataRelation("FK_InterviewPPBF_Participant", New Global.System.Data.DataColumn() {Me.tableParticipant.IDColumn}, New Global.System.Data.DataColumn() {Me.tableInterviewPPBF.Part_IDColumn}, false)
+        Me.relationFK_InterviewPPBF_Participant.Nested = true
+        Me.Relations.Add(Me.relationFK_InterviewPPBF_Participant)
+        Me.relationFK_PregnantInterviewRisk_PregnantInterview = New Global.System.Data.DataRelation("FK_PregnantInterviewRisk_PregnantInterview", New Global.System.Data.DataColumn() {Me.tableInterviewPregnant.IDColumn}, New Global.System.Data.DataColumn() {Me.tablePregnantInterviewRisk.IP_IDColumn}, false)
+        Me.relationFK_PregnantInterviewRisk_PregnantInterview.Nested = true
+        Me.Relations.Add(Me.relationFK_PregnantInterviewRisk_PregnantInterview)
+        Me.relationFK_InterviewPregnant_Participant = New Global.System.Data.DataRelation("FK_InterviewPregnant_Participant", New Global.System.Data.DataColumn() {Me.tableParticipant.IDColumn}, New Global.System.Data.DataColumn() {Me.tableInterviewPregnant.Part_IDColumn}, false)
+        Me.relationFK_InterviewPregnant_Participant.Nested = true
+        Me.Relations.Add(Me.relationFK_InterviewPregnant_Participant)
+        Me.relationFK_ScannedDocument_Partcipant = New Global.System.Data.DataRelation("FK_ScannedDocument_Partcipant", New Global.System.Data.DataColumn() {Me.tableParticipant.IDColumn}, New Global.System.Data.DataColumn() {Me.tableParticipantScannedDocument.Part_IdColumn}, false)
+        Me.relationFK_ScannedDocument_Partcipant.Nested = true
+        Me.Relations.Add(Me.relationFK_ScannedDocument_Partcipant)
+        Me.relationFK_Participant_Breastfeeding = New Global.System.Data.DataRelation("FK_Participant_Breastfeeding", New Global.System.Data.DataColumn() {Me.tableParticipant.IDColumn}, New Global.System.Data.DataColumn() {Me.tableBreastfeeding.Part_IDColumn}, false)
+        Me.relationFK_Participant_Breastfeeding.Nested = true
+        Me.Relations.Add(Me.relationFK_Participant_Breastfeeding)
+        Me.relationFK_FamilyMember_Participant = New Global.System.Data.DataRelation("FK_FamilyMember_Participant", New Global.System.Data.DataColumn() {Me.tableFamilyMember.IDColumn}, New Global.System.Data.DataColumn() {Me.tableParticipant.FMem_IDColumn}, false)
+        Me.relationFK_FamilyMember_Participant.Nested = true
+        Me.Relations.Add(Me.relationFK_FamilyMember_Participant)
+        Me.relationFamilyMember_FMAlias = New Global.System.Data.DataRelation("FamilyMember_FMAlias", New Global.System.Data.DataColumn() {Me.tableFamilyMember.IDColumn}, New Global.System.Data.DataColumn() {Me.tableFMAlias.FMem_IDColumn}, false)
+        Me.relationFamilyMember_FMAlias.Nested = true
+        Me.Relations.Add(Me.relationFamilyMember_FMAlias)
+        Me.relationFamilyMember_ProxyEndorserApproval = New Global.System.Data.DataRelation("FamilyMember_ProxyEndorserApproval", New Global.System.Data.DataColumn() {Me.tableFamilyMember.IDColumn}, New Global.System.Data.DataColumn() {Me.tableProxyEndorserApproval.FMem_IDColumn}, false)
+        Me.relationFamilyMember_ProxyEndorserApproval.Nested = true
+        Me.Relations.Add(Me.relationFamilyMember_ProxyEndorserApproval)
+        Me.relationFK_FamilyMember_BenefitFam = New Global.System.Data.DataRelation("FK_FamilyMember_BenefitFam", New Global.System.Data.DataColumn() {Me.tableBenefitFamily.IDColumn}, New Global.System.Data.DataColumn() {Me.tableFamilyMember.BFam_IDColumn}, false)
+        Me.relationFK_FamilyMember_BenefitFam.Nested = true
+        Me.Relations.Add(Me.relationFK_FamilyMember_BenefitFam)
+        Me.relationBenefitFamily_CustomerService = New Global.System.Data.DataRelation("BenefitFamily_CustomerService", New Global.System.Data.DataColumn() {Me.tableBenefitFamily.IDColumn}, New Global.System.Data.DataColumn() {Me.tableCustomerService.BFam_IDColumn}, false)
+        Me.relationBenefitFamily_CustomerService.Nested = true
+        Me.Relations.Add(Me.relationBenefitFamily_CustomerService)
+        Me.relationFK_IncomeDetermDetail_IncomeDeterm = New Global.System.Data.DataRelation("FK_IncomeDetermDetail_IncomeDeterm", New Global.System.Data.DataColumn() {Me.tableIncomeDeterm.IDColumn}, New Global.System.Data.DataColumn() {Me.tableIncomeDetermDetail.IncD_IDColumn}, false)
+        Me.relationFK_IncomeDetermDetail_IncomeDeterm.Nested = true
+        Me.Relations.Add(Me.relationFK_IncomeDetermDetail_IncomeDeterm)
+        Me.relationIncFamily_IncomeDeterm_FK1 = New Global.System.Data.DataRelation("IncFamily_IncomeDeterm_FK1", New Global.System.Data.DataColumn() {Me.tableIncomeFamily.IDColumn}, New Global.System.Data.DataColumn() {Me.tableIncomeDeterm.IncF_IDColumn}, false)
+        Me.relationIncFamily_IncomeDeterm_FK1.Nested = true
+        Me.Relations.Add(Me.relationIncFamily_IncomeDeterm_FK1)
+        Me.relationFK_EBTIssuedFood_EBTIssuance = New Global.System.Data.DataRelation("FK_EBTIssuedFood_EBTIssuance", New Global.System.Data.DataColumn() {Me.tableEBTIssuance.IDColumn}, New Global.System.Data.DataColumn() {Me.tableEBTIssuedFood.EBTI_IDColumn}, false)
+        Me.relationFK_EBTIssuedFood_EBTIssuance.Nested = true
+        Me.Relations.Add(Me.relationFK_EBTIssuedFood_EBTIssuance)
+        Me.relationFK_EBTUniqueIssuance_EBTIssuance = New Global.System.Data.DataRelation("FK_EBTUniqueIssuance_EBTIssuance", New Global.System.Data.DataColumn() {Me.tableEBTIssuance.IDColumn}, New Global.System.Data.DataColumn() {Me.tableEBTUniqueIssuance.EBTI_IDColumn}, false)
+        Me.relationFK_EBTUniqueIssuance_EBTIssuance.Nested = true
+        Me.Relations.Add(Me.relationFK_EBTUniqueIssuance_EBTIssuance)
+        Me.relationFK_EBTIssuance_EBTCard = New Global.System.Data.DataRelation("FK_EBTIssuance_EBTCard", New Global.System.Data.DataColumn() {Me.tableEBTCard.IDColumn}, New Global.System.Data.DataColumn() {Me.tableEBTIssuance.EBTC_IDColumn}, false)
+        Me.relationFK_EBTIssuance_EBTCard.Nested = true
+        Me.Relations.Add(Me.relationFK_EBTIssuance_EBTCard)
+        Me.relationFK_EBTCardTransaction_EBTCard = New Global.System.Data.DataRelation("FK_EBTCardTransaction_EBTCard", New Global.System.Data.DataColumn() {Me.tableEBTCard.IDColumn}, New Global.System.Data.DataColumn() {Me.tableEBTCardTransaction.EBTC_IDColumn}, false)
+        Me.relationFK_EBTCardTransaction_EBTCard.Nested = true
+        Me.Relations.Add(Me.relationFK_EBTCardTransaction_EBTCard)
+        Me.relationFK_EBTAdjustmentFood_EBTAdjustmentTransaction = New Global.System.Data.DataRelation("FK_EBTAdjustmentFood_EBTAdjustmentTransaction", New Global.System.Data.DataColumn() {Me.tableEBTAdjustmentTransaction.IDColumn}, New Global.System.Data.DataColumn() {Me.tableEBTAdjustmentFood.EBTA_IDColumn}, false)
+        Me.relationFK_EBTAdjustmentFood_EBTAdjustmentTransaction.Nested = true
+        Me.Relations.Add(Me.relationFK_EBTAdjustmentFood_EBTAdjustmentTransaction)
+        Me.relationFK_EBTAdjustmentTransaction_EBTCard = New Global.System.Data.DataRelation("FK_EBTAdjustmentTransaction_EBTCard", New Global.System.Data.DataColumn() {Me.tableEBTCard.IDColumn}, New Global.System.Data.DataColumn() {Me.tableEBTAdjustmentTransaction.EBTC_IDColumn}, false)
+        Me.relationFK_EBTAdjustmentTransaction_EBTCard.Nested = true
+        Me.Relations.Add(Me.relationFK_EBTAdjustmentTransaction_EBTCard)
+        Me.relationFK_ARFE2_ARFD4 = New Global.System.Data.DataRelation("FK_ARFE2_ARFD4", New Global.System.Data.DataColumn() {Me.tableARFD4.IDColumn}, New Global.System.Data.DataColumn() {Me.tableARFE2.ARFD4_IDColumn}, false)
+        Me.relationFK_ARFE2_ARFD4.Nested = true
+        Me.Relations.Add(Me.relationFK_ARFE2_ARFD4)
+        Me.relationFK_EBTCard_ARFD4 = New Global.System.Data.DataRelation("FK_EBTCard_ARFD4", New Global.System.Data.DataColumn() {Me.tableEBTCard.IDColumn}, New Global.System.Data.DataColumn() {Me.tableARFD4.EBTC_IDColumn}, false)
+        Me.relationFK_EBTCard_ARFD4.Nested = true
+        Me.Relations.Add(Me.relationFK_EBTCard_ARFD4)
+        Me.relationFK_EBTRemoteIssuedFood_EBTRemoteIssuance = New Global.System.Data.DataRelation("FK_EBTRemoteIssuedFood_EBTRemoteIssuance", New Global.System.Data.DataColumn() {Me.tableEBTRemoteIssuance.IDColumn}, New Global.System.Data.DataColumn() {Me.tableEBTRemoteIssuedFood.EBTRI_IDColumn}, false)
+        Me.relationFK_EBTRemoteIssuedFood_EBTRemoteIssuance.Nested = true
+        Me.Relations.Add(Me.relationFK_EBTRemoteIssuedFood_EBTRemoteIssuance)
+        Me.relationFK_EBTRemoteIssuance_EBTCard = New Global.System.Data.DataRelation("FK_EBTRemoteIssuance_EBTCard", New Global.System.Data.DataColumn() {Me.tableEBTCard.IDColumn}, New Global.System.Data.DataColumn() {Me.tableEBTRemoteIssuance.EBTC_IDColumn}, false)
+        Me.relationFK_EBTRemoteIssuance_EBTCard.Nested = true
+        Me.Relations.Add(Me.relationFK_EBTRemoteIssuance_EBTCard)
+        Me.relationFK_EBTCard_EBTIncomeFamily = New Global.System.Data.DataRelation("FK_EBTCard_EBTIncomeFamily", New Global.System.Data.DataColumn() {Me.tableIncomeFamily.IDColumn}, New Global.System.Data.DataColumn() {Me.tableEBTCard.IncF_IDColumn}, false)
+        Me.relationFK_EBTCard_EBTIncomeFamily.Nested = true
+        Me.Relations.Add(Me.relationFK_EBTCard_EBTIncomeFamily)
+        Me.relationFK_EUIssuanceRemoved_IncomeFamily = New Global.System.Data.DataRelation("FK_EUIssuanceRemoved_IncomeFamily", New Global.System.Data.DataColumn() {Me.tableIncomeFamily.IDColumn}, New Global.System.Data.DataColumn() {Me.tableEUIssuanceRemoved.IncF_IDColumn}, false)
+        Me.relationFK_EUIssuanceRemoved_IncomeFamily.Nested = true
+        Me.Relations.Add(Me.relationFK_EUIssuanceRemoved_IncomeFamily)
+        Me.relationFK_IncomeFamily_EBTUndistributedFood = New Global.System.Data.DataRelation("FK_IncomeFamily_EBTUndistributedFood", New Global.System.Data.DataColumn() {Me.tableIncomeFamily.IDColumn}, New Global.System.Data.DataColumn() {Me.tableEBTUndistributedFood.IncF_IDColumn}, false)
+        Me.relationFK_IncomeFamily_EBTUndistributedFood.Nested = true
+        Me.Relations.Add(Me.relationFK_IncomeFamily_EBTUndistributedFood)
+        Me.relationBenefitFamily_IncomeFamily = New Global.System.Data.DataRelation("BenefitFamily_IncomeFamily", New Global.System.Data.DataColumn() {Me.tableBenefitFamily.IDColumn}, New Global.System.Data.DataColumn() {Me.tableIncomeFamily.BFam_IDColumn}, false)
+        Me.relationBenefitFamily_IncomeFamily.Nested = true
+        Me.Relations.Add(Me.relationBenefitFamily_IncomeFamily)
+        Me.relationBenefitFamily_MotorVoter = New Global.System.Data.DataRelation("BenefitFamily_MotorVoter", New Global.System.Data.DataColumn() {Me.tableBenefitFamily.IDColumn}, New Global.System.Data.DataColumn() {Me.tableMotorVoter.BFam_IDColumn}, false)
+        Me.relationBenefitFamily_MotorVoter.Nested = true
+        Me.Relations.Add(Me.relationBenefitFamily_MotorVoter)
+        Me.relationFK_Residency_BenefitFam = New Global.System.Data.DataRelation("FK_Residency_BenefitFam", New Global.System.Data.DataColumn() {Me.tableBenefitFamily.IDColumn}, New Global.System.Data.DataColumn() {Me.tableResidency.BFam_IDColumn}, false)
+        Me.relationFK_Residency_BenefitFam.Nested = true
+        Me.Relations.Add(Me.relationFK_Residency_BenefitFam)
+        Me.relationFK_SignatureImage_BenefitFamily = New Global.System.Data.DataRelation("FK_SignatureImage_BenefitFamily", New Global.System.Data.DataColumn() {Me.tableBenefitFamily.IDColumn}, New Global.System.Data.DataColumn() {Me.tableSignatureImage.BFam_IDColumn}, false)
+        Me.relationFK_SignatureImage_BenefitFamily.Nested = true
+        Me.Relations.Add(Me.relationFK_SignatureImage_BenefitFamily)
+        Me.relationFK_Appointment_BenefitFamily = New Global.System.Data.DataRelation("FK_Appointment_BenefitFamily", New Global.System.Data.DataColumn() {Me.tableBenefitFamily.IDColumn}, New Global.System.Data.DataColumn() {Me.tableAppointmentHistoryReadOnly.BFam_IDColumn}, false)
+        Me.relationFK_Appointment_BenefitFamily.Nested = true
+        Me.Relations.Add(Me.relationFK_Appointment_BenefitFamily)
+        Me.relationFK_ScannedDocument_BenefitFam = New Global.System.Data.DataRelation("FK_ScannedDocument_BenefitFam", New Global.System.Data.DataColumn() {Me.tableBenefitFamily.IDColumn}, New Global.System.Data.DataColumn() {Me.tableScannedDocument.BFam_IDColumn}, false)
+        Me.relationFK_ScannedDocument_BenefitFam.Nested = true
+        Me.Relations.Add(Me.relationFK_ScannedDocument_BenefitFam)
+        Me.relationFK_SRxContents_StateRx = New Global.System.Data.DataRelation("FK_SRxContents_StateRx", New Global.System.Data.DataColumn() {Me.tableStateRx.IDColumn}, New Global.System.Data.DataColumn() {Me.tableSRxContents.SRx_IDColumn}, false)
+        Me.relationFK_SRxContents_StateRx.Nested = true
+        Me.Relations.Add(Me.relationFK_SRxContents_StateRx)
+        Me.relationFK_SFIContents_StateFI = New Global.System.Data.DataRelation("FK_SFIContents_StateFI", New Global.System.Data.DataColumn() {Me.tableStateFI.IDColumn}, New Global.System.Data.DataColumn() {Me.tableSFIContents.SFI_IDColumn}, false)
+        Me.relationFK_SFIContents_StateFI.Nested = true
+        Me.Relations.Add(Me.relationFK_SFIContents_StateFI)
+        Me.relationFK_AppointmentParticipant_Appointment = New Global.System.Data.DataRelation("FK_AppointmentParticipant_Appointment", New Global.System.Data.DataColumn() {Me.tableAppointment.IDColumn}, New Global.System.Data.DataColumn() {Me.tableAppointmentParticipant.APT_IdColumn}, false)
+        Me.relationFK_AppointmentParticipant_Appointment.Nested = true
+        Me.Relations.Add(Me.relationFK_AppointmentParticipant_Appointment)
+        Me.relationFK1_BreastPump_SerializedInventoryItemHistory = New Global.System.Data.DataRelation("FK1_BreastPump_SerializedInventoryItemHistory", New Global.System.Data.DataColumn() {Me.tableSerializedInventoryItemHistory.IDColumn}, New Global.System.Data.DataColumn() {Me.tableBreastPump.SIIHIssued_IDColumn}, false)
+        Me.Relations.Add(Me.relationFK1_BreastPump_SerializedInventoryItemHistory)
+        Me.relationFK2_BreastPump_SerializedInventoryItemHistory = New Global.System.Data.DataRelation("FK2_BreastPump_SerializedInventoryItemHistory", New Global.System.Data.DataColumn() {Me.tableSerializedInventoryItemHistory.IDColumn}, New Global.System.Data.DataColumn() {Me.tableBreastPump.SIIHDisposition_IDColumn}, false)
+        Me.Relations.Add(Me.relationFK2_BreastPump_SerializedInventoryItemHistory)
+        Me.relationFK_ParticipantIncFamily_IncFamily = New Global.System.Data.DataRelation("FK_ParticipantIncFamily_IncFamily", New Global.System.Data.DataColumn() {Me.tableIncomeFamily.IDColumn}, New Global.System.Data.DataColumn() {Me.tableParticipantIncFamily.IncF_IDColumn}, false)
+        Me.Relations.Add(Me.relationFK_ParticipantIncFamily_IncFamily)
+        Me.relationFK_FCPNutritionEducation_FamilyCarePlan = New Global.System.Data.DataRelation("FK_FCPNutritionEducation_FamilyCarePlan", New Global.System.Data.DataColumn() {Me.tableFamilyCarePlan.IDColumn}, New Global.System.Data.DataColumn() {Me.tableFCPNutritionEducation.FCP_IDColumn}, false)
+        Me.Relations.Add(Me.relationFK_FCPNutritionEducation_FamilyCarePlan)
+        Me.relationFK_FI_ParticipantRx = New Global.System.Data.DataRelation("FK_FI_ParticipantRx", New Global.System.Data.DataColumn() {Me.tableParticipantRX.IDColumn}, New Global.System.Data.DataColumn() {Me.tableFI.PRX_IDColumn}, false)
+        Me.Relations.Add(Me.relationFK_FI_ParticipantRx)
+        Me.relationFK_ParticipantEBTIssuance_ParticipantRx = New Global.System.Data.DataRelation("FK_ParticipantEBTIssuance_ParticipantRx", New Global.System.Data.DataColumn() {Me.tableParticipantRX.IDColumn}, New Global.System.Data.DataColumn() {Me.tableParticipantEBTIssuance.PRx_IDColumn}, false)
+        Me.Relations.Add(Me.relationFK_ParticipantEBTIssuance_ParticipantRx)
+        Me.relationFK_StateRx_ParticipantRX = New Global.System.Data.DataRelation("FK_StateRx_ParticipantRX", New Global.System.Data.DataColumn() {Me.tableStateRx.IDColumn}, New Global.System.Data.DataColumn() {Me.tableParticipantRX.SRx_IDColumn}, false)
+        Me.Relations.Add(Me.relationFK_StateRx_ParticipantRX)
+        Me.relationFK_StateRx1_ParticipantRX = New Global.System.Data.DataRelation("FK_StateRx1_ParticipantRX", New Global.System.Data.DataColumn() {Me.tableStateRx.IDColumn}, New Global.System.Data.DataColumn() {Me.tableParticipantRX.SRx1_IDColumn}, false)
+        Me.Relations.Add(Me.relationFK_StateRx1_ParticipantRX)
+        Me.relationFK_StateRx2_ParticipantRX = New Global.System.Data.DataRelation("FK_StateRx2_ParticipantRX", New Global.System.Data.DataColumn() {Me.tableStateRx.IDColumn}, New Global.System.Data.DataColumn() {Me.tableParticipantRX.SRX2_IDColumn}, false)
+        Me.Relations.Add(Me.relationFK_StateRx2_ParticipantRX)
+        Me.relationFK_ParticipantRxProdContainer_MedicalDocumentation = New Global.System.Data.DataRelation("FK_ParticipantRxProdContainer_MedicalDocumentation", New Global.System.Data.DataColumn() {Me.tableMedicalDocumentation.IDColumn}, New Global.System.Data.DataColumn() {Me.tableParticipantRxProdContainer.MedDoc_IDColumn}, false)
+        Me.Relations.Add(Me.relationFK_ParticipantRxProdContainer_MedicalDocumentation)
+        Me.relationFK_RiskHeader_Certification = New Global.System.Data.DataRelation("FK_RiskHeader_Certification", New Global.System.Data.DataColumn() {Me.tableCertification.IDColumn}, New Global.System.Data.DataColumn() {Me.tableRiskHeader.Cert_IDColumn}, false)
+        Me.Relations.Add(Me.relationFK_RiskHeader_Certification)
+        Me.relationFK_ParticipantEBTIssuance_StateFI = New Global.System.Data.DataRelation("FK_ParticipantEBTIssuance_StateFI", New Global.System.Data.DataColumn() {Me.tableStateFI.IDColumn}, New Global.System.Data.DataColumn() {Me.tableParticipantEBTIssuance.SFI_IDColumn}, false)
+        Me.Relations.Add(Me.relationFK_ParticipantEBTIssuance_StateFI)
+        Me.relationFK_StateFI_FI = New Global.System.Data.DataRelation("FK_StateFI_FI", New Global.System.Data.DataColumn() {Me.tableStateFI.IDColumn}, New Global.System.Data.DataColumn() {Me.tableFI.SFI_IDColumn}, false)
+        Me.Relations.Add(Me.relationFK_StateFI_FI)
+        Me.relationFK_SRxContents_StateFI = New Global.System.Data.DataRelation("FK_SRxContents_StateFI", New Global.System.Data.DataColumn() {Me.tableStateFI.IDColumn}, New Global.System.Data.DataColumn() {Me.tableSRxContents.SFI_IDColumn}, false)
+        Me.Relations.Add(Me.relationFK_SRxContents_StateFI)
+        Me.relationFK_FamilyReferral_SignatureImage = New Global.System.Data.DataRelation("FK_FamilyReferral_SignatureImage", New Global.System.Data.DataColumn() {Me.tableSignatureImage.IDColumn}, New Global.System.Data.DataColumn() {Me.tableFamilyReferral.SI_IDColumn}, false)
+        Me.Relations.Add(Me.relationFK_FamilyReferral_SignatureImage)
+        Me.relationFK_ParticipantViolation_SignatureImage = New Global.System.Data.DataRelation("FK_ParticipantViolation_SignatureImage", New Global.System.Data.DataColumn() {Me.tableSignatureImage.IDColumn}, New Global.System.Data.DataColumn() {Me.tableParticipantViolation.SI_IDColumn}, false)
+        Me.Relations.Add(Me.relationFK_ParticipantViolation_SignatureImage)
+        Me.relationFK_Breastpump_SignatureImage = New Global.System.Data.DataRelation("FK_Breastpump_SignatureImage", New Global.System.Data.DataColumn() {Me.tableSignatureImage.IDColumn}, New Global.System.Data.DataColumn() {Me.tableBreastPump.SI_IDColumn}, false)
+        Me.Relations.Add(Me.relationFK_Breastpump_SignatureImage)
+        Me.relationFK_ParticipantReferral_SignatureImage = New Global.System.Data.DataRelation("FK_ParticipantReferral_SignatureImage", New Global.System.Data.DataColumn() {Me.tableSignatureImage.IDColumn}, New Global.System.Data.DataColumn() {Me.tableParticipantReferral.SI_IDColumn}, false)
+        Me.Relations.Add(Me.relationFK_ParticipantReferral_SignatureImage)
+        Me.relationFK_ParticipantSanction_SignatureImage = New Global.System.Data.DataRelation("FK_ParticipantSanction_SignatureImage", New Global.System.Data.DataColumn() {Me.tableSignatureImage.IDColumn}, New Global.System.Data.DataColumn() {Me.tableParticipantSanction.SI_IDColumn}, false)
+        Me.Relations.Add(Me.relationFK_ParticipantSanction_SignatureImage)
+        Me.relationFK_ParticipantIdentity_SignatureImage = New Global.System.Data.DataRelation("FK_ParticipantIdentity_SignatureImage", New Global.System.Data.DataColumn() {Me.tableSignatureImage.IDColumn}, New Global.System.Data.DataColumn() {Me.tableParticipantIdentity.SI_IDColumn}, false)
+        Me.Relations.Add(Me.relationFK_ParticipantIdentity_SignatureImage)
+        Me.relationFK_Certification_SignatureImage = New Global.System.Data.DataRelation("FK_Certification_SignatureImage", New Global.System.Data.DataColumn() {Me.tableSignatureImage.IDColumn}, New Global.System.Data.DataColumn() {Me.tableCertification.SI_IDColumn}, false)
+        Me.Relations.Add(Me.relationFK_Certification_SignatureImage)
+        Me.relationFK_Residency_SignatureImage = New Global.System.Data.DataRelation("FK_Residency_SignatureImage", New Global.System.Data.DataColumn() {Me.tableSignatureImage.IDColumn}, New Global.System.Data.DataColumn() {Me.tableResidency.SI_IDColumn}, false)
+        Me.Relations.Add(Me.relationFK_Residency_SignatureImage)
+        Me.relationFK_IncomeDeterm_SignatureImage = New Global.System.Data.DataRelation("FK_IncomeDeterm_SignatureImage", New Global.System.Data.DataColumn() {Me.tableSignatureImage.IDColumn}, New Global.System.Data.DataColumn() {Me.tableIncomeDeterm.SI_IDColumn}, false)
+        Me.Relations.Add(Me.relationFK_IncomeDeterm_SignatureImage)
+        Me.relationFK_EUIssuanceRemoved_ParticipantRx = New Global.System.Data.DataRelation("FK_EUIssuanceRemoved_ParticipantRx", New Global.System.Data.DataColumn() {Me.tableParticipantRX.IDColumn}, New Global.System.Data.DataColumn() {Me.tableEUIssuanceRemoved.PRx_IDColumn}, false)
+        Me.Relations.Add(Me.relationFK_EUIssuanceRemoved_ParticipantRx)
+        Me.relationEUIssuanceRemoved_Participant = New Global.System.Data.DataRelation("EUIssuanceRemoved_Participant", New Global.System.Data.DataColumn() {Me.tableParticipant.IDColumn}, New Global.System.Data.DataColumn() {Me.tableEUIssuanceRemoved.Part_IDColumn}, false)
+        Me.Relations.Add(Me.relationEUIssuanceRemoved_Participant)
+        Me.relationFK_EUIssuanceRemoved_StateFI = New Global.System.Data.DataRelation("FK_EUIssuanceRemoved_StateFI", New Global.System.Data.DataColumn() {Me.tableStateFI.IDColumn}, New Global.System.Data.DataColumn() {Me.tableEUIssuanceRemoved.SFI_IDColumn}, false)
+        Me.Relations.Add(Me.relationFK_EUIssuanceRemoved_StateFI)
+        Me.relationFK_AppointmentParticipant_Appointment1 = New Global.System.Data.DataRelation("FK_AppointmentParticipant_Appointment1", New Global.System.Data.DataColumn() {Me.tableAppointmentHistoryReadOnly.IDColumn}, New Global.System.Data.DataColumn() {Me.tableAppointmentParticipant.APT_IdColumn}, false)
+        Me.Relations.Add(Me.relationFK_AppointmentParticipant_Appointment1)
+        Me.relationFK_Appointment_BenefitFamily1 = New Global.System.Data.DataRelation("FK_Appointment_BenefitFamily1", New Global.System.Data.DataColumn() {Me.tableBenefitFamily.IDColumn}, New Global.System.Data.DataColumn() {Me.tableAppointment.BFam_IDColumn}, false)
+        Me.Relations.Add(Me.relationFK_Appointment_BenefitFamily1)
+        Me.relationFK_AppointmentParticipant_Participant = New Global.System.Data.DataRelation("FK_AppointmentParticipant_Participant", New Global.System.Data.DataColumn() {Me.tableParticipant.IDColumn}, New Global.System.Data.DataColumn() {Me.tableAppointmentParticipant.Part_IDColumn}, false)
+        Me.Relations.Add(Me.relationFK_AppointmentParticipant_Participant)
+        Me.relationFK_ScannedDocument_BenefitFam1 = New Global.System.Data.DataRelation("FK_ScannedDocument_BenefitFam1", New Global.System.Data.DataColumn() {Me.tableBenefitFamily.IDColumn}, New Global.System.Data.DataColumn() {Me.tableParticipantScannedDocument.BFam_IDColumn}, false)
+        Me.Relations.Add(Me.relationFK_ScannedDocument_BenefitFam1)
+        Me.relationFK_ScannedDocument_Partcipant1 = New Global.System.Data.DataRelation("FK_ScannedDocument_Partcipant1", New Global.System.Data.DataColumn() {Me.tableParticipant.IDColumn}, New Global.System.Data.DataColumn() {Me.tableScannedDocument.Part_IDColumn}, false)
+        Me.Relations.Add(Me.relationFK_ScannedDocument_Partcipant1)
+    End Sub
+    
+End Class

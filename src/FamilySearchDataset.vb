@@ -1,0 +1,6 @@
+Partial Class FamilySearchDataset
+    Partial Class FamilySearchResultDataTable
+
+    End Class
+
+End Class

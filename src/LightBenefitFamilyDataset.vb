@@ -1,0 +1,1 @@
+Imports TALMEBEX.Services.ClinicServices.Datasets.LightBenefitFamilyDatasetTableAdapters
