@@ -269,6 +269,7 @@ Partial Public Class CertificationSnapshotDataSet
     
     Public Overridable Sub SaveCertificationSnapshotDataSet()
         Dim adapter As CertificationSnapshotDataSetTableAdapters.CertificationSnapshotTableAdapter = New CertificationSnapshotDataSetTableAdapters.CertificationSnapshotTableAdapter()
+        adapter.Update(Me.CertificationSnapshot)
         adapter.Connection.Close()
         adapter.Dispose()
     End Sub
