@@ -3,7 +3,7 @@ Partial Public Class BenefitFamilyDataset
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-    Friend Sub InitVars(ByVal initTable As Boolean)
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
         Me.tableBenefitFamily = CType(MyBase.Tables("BenefitFamily"),BenefitFamilyDataTable)
         If (initTable = true) Then
             If (Not (Me.tableBenefitFamily) Is Nothing) Then
