@@ -123,7 +123,7 @@ Namespace BenefitFamilyDatasetTableAdapters
             Me._adapter.InsertCommand.CommandText = "INSERT INTO [BreastPump] ([ID], [Preg_ID], [SIIHIssued_ID], [IssueReasonCd], [SI_" & _ 
                 "ID], [SIIHDisposition_ID], [ProofofIdentityCd], [Contact1], [Contact2], [Contact"& _ 
                 "3], [InsertStfpID], [InsertDt], [ModifyStfpID], [ModifyDt], [RecordedDt]) VALUES "& _ 
-                "(@ID, @Preg_ID, @SIIHIssued_ID, @IssueReasonCd, @SI_ID, @SIIHDisposition_ID, @Pr"& _ 
+                "(@ID, @Preg_ID, @SIIHIssued_ID, @IssueReasonCd, @SI_ID, @SIIHDisposition_ID, @Pro"& _ 
                 "ofofIdentityCd, @Contact1, @Contact2, @Contact3, @InsertStfpID, @InsertDt, @Modif"& _ 
                 "yStfpID, @ModifyDt, @RecordedDt)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
