@@ -154,7 +154,8 @@ Public Class TdsType
                 If bytes Is Nothing Then Return DBNull.Value
                 Select Case Type
                     Case &HA7, &HAF : Return Ansi.GetString(bytes)
-                    Case &HE7, &HEF, &HF1 : Return Encoding.Unicode.GetString(bytes)
+                    Case &HE7, &HEF : Return Encoding.Unicode.GetString(bytes)
+                    Case &HF1 : Return Encoding.Unicode.GetString(bytes).TrimStart(ChrW(&HFEFF))
                     Case Else : Return bytes
                 End Select
         End Select
