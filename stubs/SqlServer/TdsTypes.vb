@@ -45,9 +45,9 @@ Public Class TdsType
     ''' DECIMAL(9,2) or UNIQUEIDENTIFIER; SQLite's own names map to their nearest types.
     ''' </summary>
     Public Shared Function FromSqlName(ByVal declared As String) As TdsType
-        Dim m As Match = Regex.Match(If(declared, "").Trim(), "^([A-Za-z_ ]+?)\s*(?:\(\s*(-?\d+)\s*(?:,\s*(\d+)\s*)?\))?$")
+        Dim m As Match = Regex.Match(If(declared, "").Trim(), "^([A-Za-z_ ]+?)\s*(?:\(\s*(-?\d+|max)\s*(?:,\s*(\d+)\s*)?\))?$", RegexOptions.IgnoreCase)
         Dim name As String = m.Groups(1).Value.ToLowerInvariant()
-        Dim size As Integer = If(m.Groups(2).Success, CInt(m.Groups(2).Value), -1)
+        Dim size As Integer = If(m.Groups(2).Success AndAlso m.Groups(2).Value.ToLowerInvariant() <> "max", CInt(m.Groups(2).Value), -1)
         Dim scale As Integer = If(m.Groups(3).Success, CInt(m.Groups(3).Value), 0)
         Select Case name
             Case "uniqueidentifier" : Return Make(&H24, 16)
