@@ -137,7 +137,7 @@ Public Module SqlRewriter
     ''' </summary>
     Private Function RewriteTop(ByVal text As String) As String
         Do
-            Dim m As Match = Regex.Match(text, "\bTOP\s*(?:\(\s*([^()]+?)\s*\)|(\d+|@\w+))(\s+PERCENT)?", RegexOptions.IgnoreCase)
+            Dim m As Match = Regex.Match(text, "\bTOP\b\s*(?:\(\s*([^()]+?)\s*\)|(\d+|@\w+))(\s+PERCENT)?", RegexOptions.IgnoreCase)
             If Not m.Success Then Return text
             Dim count As String = If(m.Groups(1).Success, m.Groups(1).Value, m.Groups(2).Value)
             Dim [end] As Integer = EndOfLevel(text, m.Index + m.Length)
