@@ -49,9 +49,8 @@ Public Class SqlServerStandIn
         Try
             Dim session As New TdsSession(client.GetStream(), runner)
             session.Run()
-        Catch ex As IOException
-        Catch ex As ObjectDisposedException
-        Catch ex As SocketException
+        Catch ex As Exception
+            ' A client that goes away, or a message the stand-in can't read, ends only this connection.
         Finally
             client.Close()
             SyncLock clients
