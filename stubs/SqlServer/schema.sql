@@ -1657,3 +1657,23 @@ CREATE TABLE [Vendor] (
     [FFVendorID] INT,
     [StoreName] VARCHAR(50)
 );
+
+-- Issue 8: tables that only stored procedures read (usp_GetIssuedFoodItems,
+-- usp_WIC_Select_ProductContainer), shaped by the columns their adapters map.
+CREATE TABLE [ProductContainer] (
+    [ID] UNIQUEIDENTIFIER PRIMARY KEY,
+    [FoodCategoryID] UNIQUEIDENTIFIER,
+    [FIDc] VARCHAR(100),
+    [UOMCd] CHAR(4),
+    [ContainerSizeCd] CHAR(4),
+    [DirectShipCandidateIn] BIT,
+    [OPCon_ID] UNIQUEIDENTIFIER
+);
+
+CREATE TABLE [FoodCategory] (
+    [ID] UNIQUEIDENTIFIER PRIMARY KEY,
+    [CategoryNr] TINYINT,
+    [CategoryName] VARCHAR(50),
+    [SubcategoryNr] SMALLINT,
+    [SubCategoryName] VARCHAR(50)
+);
