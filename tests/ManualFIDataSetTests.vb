@@ -39,7 +39,7 @@ Public Class ManualFIDataSetTests
         ds.FillManualFIDataset(numbers(0) & "," & numbers(2))
 
         Assert.Equal(2, ds.FI.Count)
-        Assert.Equal({numbers(0), numbers(2)}, ds.FI.Select(Function(r) r.FI_Nr.Trim()).OrderBy(Function(n) n).ToArray())
+        Assert.Equal({numbers(0), numbers(2)}.OrderBy(Function(n) n), ds.FI.Select(Function(r) r.FI_Nr.Trim()).OrderBy(Function(n) n))
         Assert.Equal(New DateTimeOffset(2024, 7, 1, 0, 0, 0, TimeSpan.Zero), ds.FI(0).FirstUseDt)
         Assert.Equal(4, ds.ProductContainer.Count)
         Assert.Equal(2, ds.ProductContainer.Where(Function(r) r.FIDc = "Milk 2").Count())
