@@ -1657,3 +1657,24 @@ CREATE TABLE [Vendor] (
     [FFVendorID] INT,
     [StoreName] VARCHAR(50)
 );
+
+-- Schema additions for issue 7: the reference tables and columns that the search procedures read
+-- (agency and clinic numbers, counselor names, farmers' market seasons).
+ALTER TABLE [Clinic] ADD [FFClinicID] INT;
+ALTER TABLE [Clinic] ADD [LA_ID] UNIQUEIDENTIFIER;
+
+CREATE TABLE [LocalAgency] (
+    [ID] UNIQUEIDENTIFIER PRIMARY KEY,
+    [FFLocalAgencyID] SMALLINT
+);
+
+CREATE TABLE [StaffPerson] (
+    [ID] UNIQUEIDENTIFIER PRIMARY KEY,
+    [FirstName] VARCHAR(30),
+    [LastName] VARCHAR(30)
+);
+
+CREATE TABLE [FMGrowingSeason] (
+    [ID] UNIQUEIDENTIFIER PRIMARY KEY,
+    [Year] VARCHAR(4)
+);
