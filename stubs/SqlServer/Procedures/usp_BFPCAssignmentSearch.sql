@@ -2,11 +2,11 @@
 -- @BFPCFirstName varchar(30), @BFPCLastName varchar(30), @Category varchar(4), @BFPCNotAssigned bit,
 -- @BFPCRecentlyAssigned bit, @WICStatusCd varchar(4), @ResultCount int OUTPUT).
 -- Returns the participants, with the breastfeeding peer counselor (BFPC) of their family
--- (BenefitFamily.BFPC_ID, a StaffPerson), that match every filter given; a NULL filter matches all.
+-- (BenefitFamily.BFPC_ID, a StaffPerson), that match every filter given. A NULL filter matches all.
 -- @FFLocalAgencyID, @FFClinicID: the agency and clinic numbers of the family's current clinic (FamilyClinic
--- without EndDt); @BFPCFirstName, @BFPCLastName: the counselor's names starting so, or with @Soundex = 1
--- names of the same SOUNDEX code; @Category, @WICStatusCd: the latest participant type and WIC status
--- recorded (ParticipantType, ParticipantStatus); @BFPCNotAssigned = 1: families without a counselor;
+-- without EndDt). @BFPCFirstName, @BFPCLastName: the counselor's names starting so, or with @Soundex = 1
+-- names of the same SOUNDEX code. @Category, @WICStatusCd: the latest participant type and WIC status
+-- recorded (ParticipantType, ParticipantStatus). @BFPCNotAssigned = 1: families without a counselor.
 -- @BFPCRecentlyAssigned = 1: families with a counselor whose BenefitFamily row changed in the last 30 days.
 -- The pregnancy columns come from the participant's latest Pregnancy (Postpartummonths: whole months since
 -- its ActualDeliveryDt), the breastfeeding interest from the latest InterviewPregnant.

@@ -4,11 +4,11 @@
 -- @ResultCount int OUTPUT).
 -- Returns the participants, with their family's current address (FamilyAddress without EndDt) and the
 -- breastfeeding peer counselor (BFPC) of their family (BenefitFamily.BFPC_ID, a StaffPerson: Firstname1,
--- Lastname1), that match every filter given; a NULL filter matches all. @FFLocalAgencyID, @FFClinicID: the
--- agency and clinic numbers of the family's current clinic (FamilyClinic without EndDt); @LastName,
+-- Lastname1), that match every filter given. A NULL filter matches all. @FFLocalAgencyID, @FFClinicID: the
+-- agency and clinic numbers of the family's current clinic (FamilyClinic without EndDt). @LastName,
 -- @FirstName: the participant's names, @BFPCFirstName, @BFPCLastName: the counselor's, starting so, or with
--- @Soundex = 1 of the same SOUNDEX code; @Category, @WICStatusCd: the latest participant type and WIC status
--- recorded (ParticipantType, ParticipantStatus); @BFPCNotAssigned = 1: families without a counselor;
+-- @Soundex = 1 of the same SOUNDEX code. @Category, @WICStatusCd: the latest participant type and WIC status
+-- recorded (ParticipantType, ParticipantStatus). @BFPCNotAssigned = 1: families without a counselor.
 -- @BFPCRecentlyAssigned = 1: families with a counselor whose BenefitFamily row changed in the last 30 days.
 -- The pregnancy columns come from the participant's latest Pregnancy, the breastfeeding interest from the
 -- latest InterviewPregnant. @ResultCount: the number of rows returned.

@@ -1,9 +1,9 @@
 -- Stand-in for SQL Server: dbo.usp_BenefitsAvailable(@LA_ID uniqueidentifier, @Cln_ID uniqueidentifier,
 -- @Stfp_ID uniqueidentifier, @EconomicUnitNr varchar(20)).
 -- Returns the economic units (IncomeFamily) that have benefits available, that is undistributed food
--- (EBTUndistributedFood), and match every filter given; a NULL filter matches all. @LA_ID and @Cln_ID: the
--- local agency and clinic of the family's current clinic (FamilyClinic without EndDt); @Stfp_ID: the staff
--- person who left the food undistributed (EBTUndistributedFood.InsertStfpID); @EconomicUnitNr: the economic
+-- (EBTUndistributedFood), and match every filter given. A NULL filter matches all. @LA_ID and @Cln_ID: the
+-- local agency and clinic of the family's current clinic (FamilyClinic without EndDt). @Stfp_ID: the staff
+-- person who left the food undistributed (EBTUndistributedFood.InsertStfpID). @EconomicUnitNr: the economic
 -- unit number, as digits. ActiveCardNumber is the unit's latest EBT card (EBTCard).
 SELECT IncomeFamily.EconomicUnitNr, IncomeFamily.Description AS EconomicUnitName, Clinic.FFClinicID AS FFclinicId,
        LocalAgency.FFLocalAgencyID AS FFlocalAgencyID, BenefitFamily.HomePhoneAreaCd,

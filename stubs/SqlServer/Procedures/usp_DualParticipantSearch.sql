@@ -1,10 +1,10 @@
 -- Stand-in for SQL Server: dbo.usp_DualParticipantSearch(@Disconnected bit, @FirstName varchar(30),
 -- @FirstNameWild bit, @LastName varchar(30), @LastNameWild bit, @SexCd varchar(4), @BirthDt datetime).
--- Returns the participants, with their family, that match every filter given; a NULL filter matches all.
+-- Returns the participants, with their family, that match every filter given. A NULL filter matches all.
 -- @FirstName, @LastName: the member's name, equal to it (case aside), or with @FirstNameWild /
--- @LastNameWild = 1 starting with it; @SexCd: Participant.SexCd; @BirthDt: the birth date (its time is
+-- @LastNameWild = 1 starting with it. @SexCd: Participant.SexCd. @BirthDt: the birth date (its time is
 -- ignored). The stand-in holds one database, so @Disconnected changes nothing.
--- ParticipantTypeCd and WICStatusCd are the latest recorded (ParticipantType, ParticipantStatus); the
+-- ParticipantTypeCd and WICStatusCd are the latest recorded (ParticipantType, ParticipantStatus). The
 -- endorser is the family's parent/guardian member (FamilyMember.ParentGuardianIn).
 SELECT (SELECT ParticipantTypeCD FROM ParticipantType WHERE Part_ID = Participant.ID
         ORDER BY RecordedDt DESC LIMIT 1) AS ParticipantTypeCd,

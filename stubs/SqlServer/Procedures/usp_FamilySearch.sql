@@ -1,16 +1,16 @@
 -- Stand-in for SQL Server: dbo.usp_FamilySearch(@FamilyId int, @MemberId int, @OldMemberId varchar(11),
 -- @FINr varchar(10), @FMGSYear varchar(4), @CheckNr int, @EBTCardNr decimal(20,0), @EconomicUnitNr bigint).
--- Returns the family members (with their Participant row, if any) that match every filter given; a NULL
--- filter matches all. @FamilyId: BenefitFamily.FFFamilyID; @MemberId: FamilyMember.FFMemberID;
--- @OldMemberId: FamilyMember.OldMemberID; @FINr: an FI of the participant (FI.FI_Nr); @FMGSYear and
+-- Returns the family members (with their Participant row, if any) that match every filter given. A NULL
+-- filter matches all. @FamilyId: BenefitFamily.FFFamilyID. @MemberId: FamilyMember.FFMemberID.
+-- @OldMemberId: FamilyMember.OldMemberID. @FINr: an FI of the participant (FI.FI_Nr). @FMGSYear and
 -- @CheckNr: a farmers' market check book of the participant of that season (FMGrowingSeason.Year) holding
--- that check (FMCheckBookDetail.CheckNr); @EBTCardNr: an EBT card of the family's IncomeFamily;
+-- that check (FMCheckBookDetail.CheckNr). @EBTCardNr: an EBT card of the family's IncomeFamily.
 -- @EconomicUnitNr: an IncomeFamily of the family (IncomeFamily.EconomicUnitNr).
 -- FI_NR, FMGS_year, FMCBD_CheckNr and EbtCardNo hold the FI, season, check and card matched (NULL when
 -- not searched by them). The clinic is the family's current one (FamilyClinic without EndDt), the
--- agency that clinic's; the participant type and WIC status are the latest recorded (ParticipantType,
+-- agency that clinic's. The participant type and WIC status are the latest recorded (ParticipantType,
 -- ParticipantStatus). SexCd to EndorserFFMemberID come from the member's StatewideList row (the endorser
--- is its parent/guardian). DeceasedIn: the member is hidden for reason 'DEC' (FamilyMember.HideReasonCd);
+-- is its parent/guardian). DeceasedIn: the member is hidden for reason 'DEC' (FamilyMember.HideReasonCd).
 -- OverageIn: born five or more years ago. ResultCount: the number of rows returned.
 SELECT BenefitFamily.ID AS BFam_ID, CONVERT(DATETIME, FamilyMember.BirthDt) AS BirthDt, FamilyMember.ID AS FMem_ID,
        FamilyMember.FFMemberID, FamilyMember.FirstName, FamilyMember.LastName, FamilyMember.LastNameSuffix,

@@ -1,16 +1,16 @@
 -- Stand-in for SQL Server: dbo.usp_FamilySearchNonSimple(@LocalAgencyId int, @ClinicId int, @Soundex bit,
 -- @AliasName bit, @WaitingList bit, @LastName varchar(30), @FirstName varchar(30), @BirthDt varchar(10),
 -- @ZipCode varchar(5), @HomePhoneAreaCd varchar(3), @HomePhoneNr varchar(7)).
--- Returns the family members (with their Participant row, if any) that match every filter given; a NULL
+-- Returns the family members (with their Participant row, if any) that match every filter given. A NULL
 -- filter matches all. @LocalAgencyId and @ClinicId: the agency and clinic numbers of the family's current
--- clinic (FamilyClinic without EndDt); @LastName, @FirstName: names starting so, or with @Soundex = 1
--- names of the same SOUNDEX code; with @AliasName = 1 a member also matches by one of its FMAlias names;
--- @WaitingList = 1: only participants on the waiting list (ParticipantWaitlist); @BirthDt: the birth date,
--- 'yyyy-MM-dd'; @ZipCode: the zip code of the family's current address (FamilyAddress without EndDt);
+-- clinic (FamilyClinic without EndDt). @LastName, @FirstName: names starting so, or with @Soundex = 1
+-- names of the same SOUNDEX code. With @AliasName = 1 a member also matches by one of its FMAlias names.
+-- @WaitingList = 1: only participants on the waiting list (ParticipantWaitlist). @BirthDt: the birth date,
+-- 'yyyy-MM-dd'. @ZipCode: the zip code of the family's current address (FamilyAddress without EndDt).
 -- @HomePhoneAreaCd, @HomePhoneNr: the family's home phone.
--- The participant type and WIC status are the latest recorded (ParticipantType, ParticipantStatus);
+-- The participant type and WIC status are the latest recorded (ParticipantType, ParticipantStatus).
 -- SexCd to EndorserFFMemberID come from the member's StatewideList row (the endorser is its
--- parent/guardian). DeceasedIn: the member is hidden for reason 'DEC' (FamilyMember.HideReasonCd);
+-- parent/guardian). DeceasedIn: the member is hidden for reason 'DEC' (FamilyMember.HideReasonCd).
 -- OverageIn: born five or more years ago. ResultCount: the number of rows returned.
 SELECT BenefitFamily.ID AS BFam_ID, FamilyMember.ID AS FMem_ID, FamilyMember.FFMemberID, FamilyMember.FirstName,
        FamilyMember.LastName, FamilyMember.LastNameSuffix, FamilyMember.MiddleName,

@@ -2,13 +2,13 @@
 -- @WaitingList bit, @LastName varchar(30), @FirstName varchar(30), @BirthDt varchar(10), @ZipCode varchar(5),
 -- @HomePhoneAreaCd varchar(3), @HomePhoneNr varchar(7), @FFMemberID int).
 -- Returns the StatewideList rows, with their benefit family (by FFFamilyID) and family member (by
--- FFMemberID), that match every filter given; a NULL filter matches all. Each filter reads the
+-- FFMemberID), that match every filter given. A NULL filter matches all. Each filter reads the
 -- StatewideList column of its name: @LocalAgencyId FFLocalAgencyID, @ClinicId FFClinicID, @FFMemberID
--- FFMemberID; @LastName, @FirstName: names starting so, or with @Soundex = 1 names of the same SOUNDEX
--- code; @BirthDt: the birth date, 'yyyy-MM-dd'; @WaitingList = 1: only participants on the waiting list
+-- FFMemberID. @LastName, @FirstName: names starting so, or with @Soundex = 1 names of the same SOUNDEX
+-- code. @BirthDt: the birth date, 'yyyy-MM-dd'. @WaitingList = 1: only participants on the waiting list
 -- (ParticipantWaitlist of the member's Participant).
--- DeceasedIn: the member is hidden for reason 'DEC' (FamilyMember.HideReasonCd); OverageIn: born five or
--- more years ago; the endorser is the parent/guardian of the row. ResultCount: the number of rows returned.
+-- DeceasedIn: the member is hidden for reason 'DEC' (FamilyMember.HideReasonCd). OverageIn: born five or
+-- more years ago. The endorser is the parent/guardian of the row. ResultCount: the number of rows returned.
 SELECT BenefitFamily.ID AS BFam_ID, FamilyMember.ID AS FMem_ID, StatewideList.FFMemberID, StatewideList.FirstName,
        StatewideList.LastName, StatewideList.LastNameSuffix, StatewideList.MiddleName,
        StatewideList.WICStatusCd AS Part_DN_WICStatusCd, StatewideList.ParticipantTypeCd AS Part_TypeCd,

@@ -1,10 +1,10 @@
 -- Stand-in for SQL Server: dbo.usp_InvestigatorFamilySearch(@AgencyId int, @InvestigatorType varchar(4)).
--- Returns the participants of the families that match every filter given; a NULL filter matches all.
--- @AgencyId: the agency number of the family's current clinic (FamilyClinic without EndDt);
+-- Returns the participants of the families that match every filter given. A NULL filter matches all.
+-- @AgencyId: the agency number of the family's current clinic (FamilyClinic without EndDt).
 -- @InvestigatorType: the family's investigator code (BenefitFamily.InvestigatorCd).
--- The zip code is that of the family's current address (FamilyAddress without EndDt); Category and
+-- The zip code is that of the family's current address (FamilyAddress without EndDt). Category and
 -- WICStatusCd are the latest participant type and WIC status recorded (ParticipantType, ParticipantStatus).
--- DeceasedIn: the member is hidden for reason 'DEC' (FamilyMember.HideReasonCd); OverageIn: born five or
+-- DeceasedIn: the member is hidden for reason 'DEC' (FamilyMember.HideReasonCd). OverageIn: born five or
 -- more years ago. ResultCount: the number of rows returned.
 SELECT BenefitFamily.ID AS BFamID, FamilyMember.ID AS FMemID, Participant.ID AS PartID,
        BenefitFamily.FFFamilyID AS FFFamilyId, LocalAgency.FFLocalAgencyID, Clinic.FFClinicID,

@@ -2,11 +2,11 @@
 -- @FFClinicID int, @LastName varchar(30), @FirstName varchar(30), @BirthDt varchar(10), @Soundex bit,
 -- @AliasName bit, @ZipCode varchar(5), @HomePhoneAreaCd varchar(3), @HomePhoneNr varchar(7)).
 -- Returns the family members (with their Participant row, if any) outside the family @CurrentFFFamilyID
--- (BenefitFamily.FFFamilyID) that match every other filter given; a NULL filter matches all.
+-- (BenefitFamily.FFFamilyID) that match every other filter given. A NULL filter matches all.
 -- @FFLocalAgencyID, @FFClinicID: the agency and clinic numbers of the family's current clinic (FamilyClinic
--- without EndDt); @LastName, @FirstName: names starting so, or with @Soundex = 1 names of the same SOUNDEX
--- code; with @AliasName = 1 a member also matches by one of its FMAlias names; @BirthDt: the birth date,
--- 'yyyy-MM-dd'; @ZipCode: the zip code of the family's current address (FamilyAddress without EndDt);
+-- without EndDt). @LastName, @FirstName: names starting so, or with @Soundex = 1 names of the same SOUNDEX
+-- code. With @AliasName = 1 a member also matches by one of its FMAlias names. @BirthDt: the birth date,
+-- 'yyyy-MM-dd'. @ZipCode: the zip code of the family's current address (FamilyAddress without EndDt).
 -- @HomePhoneAreaCd, @HomePhoneNr: the family's home phone.
 -- ParticipantTypeCd and WICStatusCd are the latest recorded (ParticipantType, ParticipantStatus).
 -- ResultCount: the number of rows returned.

@@ -1,9 +1,9 @@
 -- Stand-in for SQL Server: dbo.usp_RetParticipantSimpleSearch(@FFLocalAgencyID int, @FFFamilyID int,
 -- @FFMemberID int, @OldMemberID varchar(11)).
--- Returns the family members (with their Participant row, if any) that match every filter given; a NULL
+-- Returns the family members (with their Participant row, if any) that match every filter given. A NULL
 -- filter matches all. @FFLocalAgencyID: the agency number of the family's current clinic (FamilyClinic
--- without EndDt); @FFFamilyID: BenefitFamily.FFFamilyID; @FFMemberID, @OldMemberID: FamilyMember's.
--- The zip code is that of the family's current address (FamilyAddress without EndDt); ParticipantTypeCd
+-- without EndDt). @FFFamilyID: BenefitFamily.FFFamilyID. @FFMemberID, @OldMemberID: FamilyMember's.
+-- The zip code is that of the family's current address (FamilyAddress without EndDt). ParticipantTypeCd
 -- and WICStatusCd are the latest recorded (ParticipantType, ParticipantStatus).
 SELECT (SELECT ParticipantTypeCD FROM ParticipantType WHERE Part_ID = Participant.ID
         ORDER BY RecordedDt DESC LIMIT 1) AS ParticipantTypeCd,

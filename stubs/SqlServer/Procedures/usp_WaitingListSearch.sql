@@ -1,13 +1,13 @@
 -- Stand-in for SQL Server: dbo.usp_WaitingListSearch(@FFLocalAgencyID int, @FFClinicID int, @Category varchar(4),
 -- @Priority int, @EffStartDt varchar(10), @EffEndDt varchar(10)).
--- Returns the participants on the waiting list (ParticipantWaitlist) that match every filter given; a NULL
+-- Returns the participants on the waiting list (ParticipantWaitlist) that match every filter given. A NULL
 -- filter matches all. @FFLocalAgencyID, @FFClinicID: the agency and clinic numbers of the family's current
--- clinic (FamilyClinic without EndDt); @Category: the latest participant type recorded (ParticipantType);
--- @Priority: ParticipantWaitlist.ExpectedPriorityNr; @EffStartDt, @EffEndDt ('yyyy-MM-dd'): the first and
+-- clinic (FamilyClinic without EndDt). @Category: the latest participant type recorded (ParticipantType).
+-- @Priority: ParticipantWaitlist.ExpectedPriorityNr. @EffStartDt, @EffEndDt ('yyyy-MM-dd'): the first and
 -- last day on which the participant was put on the waiting list (ParticipantWaitlist.EffectiveDt).
--- EndDate is the end date of the participant's latest Application; VOC is 'Y' when that application
+-- EndDate is the end date of the participant's latest Application. VOC is 'Y' when that application
 -- carries a verification of certification (VOCLastCertEndDt), else 'N'.
--- DeceasedIn: the member is hidden for reason 'DEC' (FamilyMember.HideReasonCd); OverageIn: born five or
+-- DeceasedIn: the member is hidden for reason 'DEC' (FamilyMember.HideReasonCd). OverageIn: born five or
 -- more years ago. ResultCount: the number of rows returned.
 SELECT BenefitFamily.ID AS BfamId, Participant.ID AS PartID, BenefitFamily.FFFamilyID, Clinic.FFClinicID AS FFclinicId,
        LocalAgency.FFLocalAgencyID, FamilyMember.FFMemberID AS FFmemberID, FamilyMember.FirstName AS Firstname,
