@@ -193,8 +193,11 @@ Public Class SqlRunner
             If found IsNot Nothing AndAlso Regex.Match(found, "^\w+").Value.Equals(declared, StringComparison.OrdinalIgnoreCase) Then Return TdsType.FromSqlName(found)
             Return TdsType.FromSqlName(declared)
         End If
-        If found IsNot Nothing Then Return TdsType.FromSqlName(found)
         Dim present As List(Of Object) = values.Where(Function(v) v IsNot Nothing AndAlso Not TypeOf v Is DBNull).ToList()
+        ' CONVERT(DATETIME, x) of a datetimeoffset column keeps its name but loses its offset.
+        If found IsNot Nothing AndAlso found.StartsWith("DATETIMEOFFSET", StringComparison.OrdinalIgnoreCase) AndAlso present.Count > 0 AndAlso
+            present.All(Function(v) Regex.IsMatch(TdsType.AsText(v), "^\d{4}-\d\d-\d\d \d\d:\d\d:\d\d(\.\d+)?$")) Then Return TdsType.FromSqlName("datetime")
+        If found IsNot Nothing Then Return TdsType.FromSqlName(found)
         If present.Count = 0 Then Return TdsType.FromSqlName("nvarchar(max)")
         If present.All(Function(v) TypeOf v Is Long) Then
             Return TdsType.FromSqlName(If(present.All(Function(v) CLng(v) >= Integer.MinValue AndAlso CLng(v) <= Integer.MaxValue), "int", "bigint"))
