@@ -41,6 +41,7 @@ Public Class BenefitFamilyDatasetTests
     Public Sub FillAndSaveBenefitFamilyDataset_RoundTripChangesNewRowsAndDeletions()
         Dim written As New BenefitFamilyDataset
         Dim familyId As Guid = AddFamily(written)
+        ' An EBT state's save leaves FI pending; the second save sends it.
         written.SaveBenefitFamilyDataset(True, True, True)
         written.SaveBenefitFamilyDataset(False, False, False)
         Dim snapshotId As String = written.CertificationSnapshot(0).ID.ToString()
