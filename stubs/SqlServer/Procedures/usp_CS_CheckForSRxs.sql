@@ -15,7 +15,7 @@ WITH xr AS (
 xc AS (
     SELECT DISTINCT upper(json_extract(j.value, '$.SRx_ID')) AS SRx_ID,
         upper(json_extract(j.value, '$.SFI_ID')) AS SFI_ID,
-        CAST(json_extract(j.value, '$.FISeqNr') AS INTEGER) AS FISeqNr
+        CAST(json_extract(j.value, '$.FISeqNr') AS INT) AS FISeqNr
     FROM json_each(xml_rows(@SRxs, 'SRxContents')) j),
 rn AS (
     SELECT SRx_ID, COUNT(*) AS N FROM SRxContents GROUP BY SRx_ID)

@@ -6,7 +6,7 @@
 --   '0F8FAD5B-D9CB-469F-A165-70867728950E:1,7C9E6679-7425-40DE-944B-E07FC1F90AE7:2'
 WITH li AS (
     SELECT DISTINCT upper(trim(substr(j.value, 1, instr(j.value, ':') - 1))) AS SFI_ID,
-        CAST(trim(substr(j.value, instr(j.value, ':') + 1)) AS INTEGER) AS FISeqNr
+        CAST(trim(substr(j.value, instr(j.value, ':') + 1)) AS INT) AS FISeqNr
     FROM json_each(split_list(@items, ',')) j),
 rn AS (
     SELECT SRx_ID, COUNT(*) AS N FROM SRxContents GROUP BY SRx_ID)

@@ -3,6 +3,6 @@
 -- the datetimeoffset columns as SQL Server converts them: the same clock time, offset +00:00.
 UPDATE FI
 SET Part_ID = @Part_ID,
-    FirstUseDt = strftime('%Y-%m-%d %H:%M:%S', @FirstUseDt) || '.0000000+00:00',
-    LastUseDt = strftime('%Y-%m-%d %H:%M:%S', @LastUseDt) || '.0000000+00:00'
+    FirstUseDt = CAST(@FirstUseDt AS DATETIMEOFFSET),
+    LastUseDt = CAST(@LastUseDt AS DATETIMEOFFSET)
 WHERE ID = @FI_ID

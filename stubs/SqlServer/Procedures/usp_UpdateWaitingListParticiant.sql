@@ -5,10 +5,7 @@
 --   'R' (remove): takes the participant off the waiting list, deleting the participant's rows.
 -- Any other letter changes nothing.
 INSERT INTO ParticipantWaitlist (ID, Part_ID, InsertStfpID, InsertDt, EffectiveDt)
-SELECT upper(substr(h, 1, 8) || '-' || substr(h, 9, 4) || '-' || substr(h, 13, 4) || '-'
-             || substr(h, 17, 4) || '-' || substr(h, 21, 12)),
-       @Part_ID, @Stfp_ID, GETDATE(), strftime('%Y-%m-%d %H:%M:%f', 'now') || '0000+00:00'
-FROM (SELECT hex(randomblob(16)) AS h)
+SELECT NEWID(), @Part_ID, @Stfp_ID, GETDATE(), SYSDATETIMEOFFSET()
 WHERE upper(@Action) = 'A'
   AND NOT EXISTS (SELECT 1 FROM ParticipantWaitlist WHERE Part_ID = @Part_ID);
 DELETE FROM ParticipantWaitlist
