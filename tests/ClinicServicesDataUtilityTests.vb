@@ -25,9 +25,9 @@ Public Class ClinicServicesDataUtilityTests
 
     Private Shared Function StoreStateFI(ByVal ParamArray contents() As Object) As Guid
         Dim id As Guid = Guid.NewGuid
-        Sql("INSERT INTO StateFI (ID) VALUES (@p0)", id)
+        Sql("INSERT INTO StateFI (ID, InsertStfpID, InsertDt) VALUES (@p0, @p0, GETDATE())", id)
         For i As Integer = 0 To contents.Length - 1 Step 2
-            Sql("INSERT INTO SFIContents (ID, PCon_ID, SFI_ID, ItemQt) VALUES (@p0, @p1, @p2, @p3)",
+            Sql("INSERT INTO SFIContents (ID, PCon_ID, SFI_ID, ItemQt, InsertStfpID, InsertDt) VALUES (@p0, @p1, @p2, @p3, @p0, GETDATE())",
                 Guid.NewGuid, contents(i), id, contents(i + 1))
         Next
         Return id
@@ -35,9 +35,9 @@ Public Class ClinicServicesDataUtilityTests
 
     Private Shared Function StoreStateRx(ByVal ParamArray contents() As Object) As Guid
         Dim id As Guid = Guid.NewGuid
-        Sql("INSERT INTO StateRx (ID) VALUES (@p0)", id)
+        Sql("INSERT INTO StateRx (ID, InsertStfpID, InsertDt) VALUES (@p0, @p0, GETDATE())", id)
         For i As Integer = 0 To contents.Length - 1 Step 2
-            Sql("INSERT INTO SRxContents (ID, SRx_ID, SFI_ID, FISeqNr) VALUES (@p0, @p1, @p2, @p3)",
+            Sql("INSERT INTO SRxContents (ID, SRx_ID, SFI_ID, FISeqNr, InsertStfpID, InsertDt) VALUES (@p0, @p1, @p2, @p3, @p0, GETDATE())",
                 Guid.NewGuid, id, contents(i), contents(i + 1))
         Next
         Return id
@@ -68,8 +68,8 @@ Public Class ClinicServicesDataUtilityTests
 
     <Fact>
     Public Sub GetStateRxs_MatchesStoredPrescriptionsByContents()
-        Dim first As Guid = Guid.NewGuid
-        Dim second As Guid = Guid.NewGuid
+        Dim first As Guid = StoreStateFI()
+        Dim second As Guid = StoreStateFI()
         Dim stored As Guid = StoreStateRx(first, 1, second, 2)
         Dim same As Guid = Guid.NewGuid
         Dim other As Guid = Guid.NewGuid
@@ -112,8 +112,8 @@ Public Class ClinicServicesDataUtilityTests
 
     <Fact>
     Public Sub GetStateRx_FindsThePrescriptionWithExactlyTheItems()
-        Dim first As Guid = Guid.NewGuid
-        Dim second As Guid = Guid.NewGuid
+        Dim first As Guid = StoreStateFI()
+        Dim second As Guid = StoreStateFI()
         Dim stored As Guid = StoreStateRx(first, 1, second, 2)
 
         Assert.Equal(stored, utility.GetStateRx(second.ToString & ":2," & first.ToString & ":1", 2).Value)
