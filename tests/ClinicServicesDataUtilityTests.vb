@@ -6,23 +6,6 @@ Public Class ClinicServicesDataUtilityTests
 
     Private ReadOnly utility As New ClinicServicesDataUtility
 
-    ''' <summary>
-    ''' Runs one statement with its values as @p0, @p1, ... and returns the first column of the
-    ''' first row, if any.
-    ''' </summary>
-    Private Shared Function Sql(ByVal text As String, ByVal ParamArray values() As Object) As Object
-        Using connection As New SqlConnection(SqlServerFixture.ConnectionString)
-            Using command As SqlCommand = connection.CreateCommand
-                command.CommandText = text
-                For i As Integer = 0 To values.Length - 1
-                    command.Parameters.AddWithValue("@p" & i, If(values(i), DBNull.Value))
-                Next
-                connection.Open()
-                Return command.ExecuteScalar
-            End Using
-        End Using
-    End Function
-
     Private Shared Function StoreStateFI(ByVal ParamArray contents() As Object) As Guid
         Dim id As Guid = Guid.NewGuid
         Sql("INSERT INTO StateFI (ID, InsertStfpID, InsertDt) VALUES (@p0, @p0, GETDATE())", id)

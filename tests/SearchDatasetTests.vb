@@ -26,22 +26,10 @@ Public Class SearchDatasetTests
         Public FFClinicID As Integer = Numbers.Next(1000, 32000)
     End Class
 
-    Private Shared Sub Execute(ByVal sql As String, ByVal ParamArray values() As Object)
-        Using connection As New SqlConnection(SqlServerFixture.ConnectionString)
-            Using command As New SqlCommand(sql, connection)
-                For i As Integer = 0 To values.Length - 1
-                    command.Parameters.AddWithValue("@p" & i, If(values(i), DBNull.Value))
-                Next
-                connection.Open()
-                command.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
     Private Shared Function WriteClinic() As Clinic
         Dim c As New Clinic
-        Execute("INSERT INTO LocalAgency (ID, FFLocalAgencyID) VALUES (@p0, @p1)", c.LAId, c.FFLocalAgencyID)
-        Execute("INSERT INTO Clinic (ID, FFClinicID, LA_ID) VALUES (@p0, @p1, @p2)", c.ClnId, c.FFClinicID, c.LAId)
+        Sql("INSERT INTO LocalAgency (ID, FFLocalAgencyID) VALUES (@p0, @p1)", c.LAId, c.FFLocalAgencyID)
+        Sql("INSERT INTO Clinic (ID, FFClinicID, LA_ID) VALUES (@p0, @p1, @p2)", c.ClnId, c.FFClinicID, c.LAId)
         Return c
     End Function
 
@@ -50,21 +38,21 @@ Public Class SearchDatasetTests
         Dim f As New Family
         Dim recorded As New DateTimeOffset(2024, 1, 2, 0, 0, 0, TimeSpan.Zero)
         Dim appId As Guid = Guid.NewGuid()
-        Execute("INSERT INTO BenefitFamily (ID, FFFamilyID, HomePhoneAreaCd, HomePhoneNr, DoNotCallIn, DoNotMailIn, ModifyDt) " &
+        Sql("INSERT INTO BenefitFamily (ID, FFFamilyID, HomePhoneAreaCd, HomePhoneNr, DoNotCallIn, DoNotMailIn, ModifyDt) " &
                 "VALUES (@p0, @p1, '555', '1234567', 0, 0, @p2)", f.BFamId, f.FFFamilyID, Date.Now)
-        Execute("INSERT INTO FamilyClinic (ID, Cln_ID, BFam_ID, EffectiveDt) VALUES (@p0, @p1, @p2, @p3)",
+        Sql("INSERT INTO FamilyClinic (ID, Cln_ID, BFam_ID, EffectiveDt) VALUES (@p0, @p1, @p2, @p3)",
                 Guid.NewGuid(), c.ClnId, f.BFamId, recorded)
-        Execute("INSERT INTO FamilyAddress (ID, BFam_ID, StreetAddrLine1, ZipCode, EffectiveDt) VALUES (@p0, @p1, '1 Main St', '12345', @p2)",
+        Sql("INSERT INTO FamilyAddress (ID, BFam_ID, StreetAddrLine1, ZipCode, EffectiveDt) VALUES (@p0, @p1, '1 Main St', '12345', @p2)",
                 Guid.NewGuid(), f.BFamId, recorded)
-        Execute("INSERT INTO FamilyMember (ID, FFMemberID, FirstName, LastName, BFam_ID, OldMemberID, BirthDt, ParentGuardianIn, ParentGuardian2In) " &
+        Sql("INSERT INTO FamilyMember (ID, FFMemberID, FirstName, LastName, BFam_ID, OldMemberID, BirthDt, ParentGuardianIn, ParentGuardian2In) " &
                 "VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, 0, 0)",
                 f.FMemId, f.FFMemberID, firstName, lastName, f.BFamId, "O" & f.FFMemberID, New DateTimeOffset(birthDt, TimeSpan.Zero))
-        Execute("INSERT INTO Participant (ID, FMem_ID, SexCd) VALUES (@p0, @p1, 'F')", f.PartId, f.FMemId)
-        Execute("INSERT INTO ParticipantType (ID, Part_ID, ParticipantTypeCD, RecordedDt) VALUES (@p0, @p1, @p2, @p3)",
+        Sql("INSERT INTO Participant (ID, FMem_ID, SexCd) VALUES (@p0, @p1, 'F')", f.PartId, f.FMemId)
+        Sql("INSERT INTO ParticipantType (ID, Part_ID, ParticipantTypeCD, RecordedDt) VALUES (@p0, @p1, @p2, @p3)",
                 Guid.NewGuid(), f.PartId, typeCd, recorded)
-        Execute("INSERT INTO Application (ID, Part_ID, ApplicationDt, ApplicationTypeCd) VALUES (@p0, @p1, @p2, 'CERT')",
+        Sql("INSERT INTO Application (ID, Part_ID, ApplicationDt, ApplicationTypeCd) VALUES (@p0, @p1, @p2, 'CERT')",
                 appId, f.PartId, recorded)
-        Execute("INSERT INTO ParticipantStatus (ID, App_ID, WICStatusCd, RecordedDt) VALUES (@p0, @p1, 'A', @p2)",
+        Sql("INSERT INTO ParticipantStatus (ID, App_ID, WICStatusCd, RecordedDt) VALUES (@p0, @p1, 'A', @p2)",
                 Guid.NewGuid(), appId, recorded)
         Return f
     End Function
@@ -75,8 +63,8 @@ Public Class SearchDatasetTests
         Dim f1 As Family = WriteFamily(c, "Ann", "Adams", #3/4/2021#)
         Dim f2 As Family = WriteFamily(c, "Bea", "Brown", #3/4/2021#)
         Dim fiNr As String = CStr(f1.FFMemberID)
-        Execute("INSERT INTO FI (ID, FI_Nr, Part_ID) VALUES (@p0, @p1, @p2)", Guid.NewGuid(), fiNr, f1.PartId)
-        Execute("INSERT INTO FI (ID, FI_Nr, Part_ID) VALUES (@p0, @p1, @p2)", Guid.NewGuid(), CStr(f2.FFMemberID), f2.PartId)
+        Sql("INSERT INTO FI (ID, FI_Nr, Part_ID) VALUES (@p0, @p1, @p2)", Guid.NewGuid(), fiNr, f1.PartId)
+        Sql("INSERT INTO FI (ID, FI_Nr, Part_ID) VALUES (@p0, @p1, @p2)", Guid.NewGuid(), CStr(f2.FFMemberID), f2.PartId)
 
         Dim ds As New FamilySearchDataset
         ds.SearchFamily(Nothing, Nothing, Nothing, fiNr, Nothing, Nothing, Nothing, Nothing)
@@ -123,7 +111,7 @@ Public Class SearchDatasetTests
         Dim c As Clinic = WriteClinic()
         Dim families As Family() = {WriteFamily(c, "Ann", "Adams", #3/4/2021#), WriteFamily(c, "Bea", "Adams", #3/4/2021#)}
         For Each f As Family In families
-            Execute("INSERT INTO StatewideList (ID, FFMemberID, FFFamilyID, FFClinicID, FFLocalAgencyID, FirstName, LastName, WICStatusCd, BirthDt) " &
+            Sql("INSERT INTO StatewideList (ID, FFMemberID, FFFamilyID, FFClinicID, FFLocalAgencyID, FirstName, LastName, WICStatusCd, BirthDt) " &
                     "VALUES (@p0, @p1, @p2, @p3, @p4, 'Ann', 'Adams', 'A', @p5)",
                     Guid.NewGuid(), f.FFMemberID, f.FFFamilyID, c.FFClinicID, c.FFLocalAgencyID, New DateTimeOffset(#3/4/2021#, TimeSpan.Zero))
         Next
@@ -141,7 +129,7 @@ Public Class SearchDatasetTests
         Dim c As Clinic = WriteClinic()
         Dim f1 As Family = WriteFamily(c, "Ann", "Adams", #3/4/2021#)
         WriteFamily(c, "Bea", "Brown", #3/4/2021#)
-        Execute("UPDATE BenefitFamily SET InvestigatorCd = 'FRD' WHERE ID = @p0", f1.BFamId)
+        Sql("UPDATE BenefitFamily SET InvestigatorCd = 'FRD' WHERE ID = @p0", f1.BFamId)
 
         Dim ds As New InvestigatorFamilySearchDataset
         ds.SearchInvestigatorFamily(c.FFLocalAgencyID, "FRD")
@@ -200,8 +188,8 @@ Public Class SearchDatasetTests
         Dim f1 As Family = WriteFamily(c, "Ann", "Adams", #3/4/2021#)
         Dim f2 As Family = WriteFamily(c, "Bea", "Brown", #3/4/2021#)
         Dim effective As New DateTimeOffset(2024, 5, 6, 9, 0, 0, TimeSpan.Zero)
-        Execute("INSERT INTO ParticipantWaitlist (ID, Part_ID, ExpectedPriorityNr, EffectiveDt) VALUES (@p0, @p1, 2, @p2)", Guid.NewGuid(), f1.PartId, effective)
-        Execute("INSERT INTO ParticipantWaitlist (ID, Part_ID, ExpectedPriorityNr, EffectiveDt) VALUES (@p0, @p1, 4, @p2)", Guid.NewGuid(), f2.PartId, effective)
+        Sql("INSERT INTO ParticipantWaitlist (ID, Part_ID, ExpectedPriorityNr, EffectiveDt) VALUES (@p0, @p1, 2, @p2)", Guid.NewGuid(), f1.PartId, effective)
+        Sql("INSERT INTO ParticipantWaitlist (ID, Part_ID, ExpectedPriorityNr, EffectiveDt) VALUES (@p0, @p1, 4, @p2)", Guid.NewGuid(), f2.PartId, effective)
 
         Dim ds As New WaitingListSearchDataset
         ds.Fill(c.FFLocalAgencyID, c.FFClinicID, "C", 2, "2024-05-01", "2024-05-31")
@@ -217,8 +205,8 @@ Public Class SearchDatasetTests
         Dim f1 As Family = WriteFamily(c, "Ann", "Adams", #3/4/1995#, "P")
         WriteFamily(c, "Bea", "Brown", #3/4/1995#, "P")
         Dim counselor As Guid = Guid.NewGuid()
-        Execute("INSERT INTO StaffPerson (ID, FirstName, LastName) VALUES (@p0, 'Carol', 'Meyer')", counselor)
-        Execute("UPDATE BenefitFamily SET BFPC_ID = @p0 WHERE ID = @p1", counselor, f1.BFamId)
+        Sql("INSERT INTO StaffPerson (ID, FirstName, LastName) VALUES (@p0, 'Carol', 'Meyer')", counselor)
+        Sql("UPDATE BenefitFamily SET BFPC_ID = @p0 WHERE ID = @p1", counselor, f1.BFamId)
 
         Dim ds As New BFPCAssignmentSearchDataset
         Dim count As Integer = ds.Fill(c.FFLocalAgencyID, c.FFClinicID, True, Nothing, "Maier", "P", Nothing, Nothing, "A")
@@ -235,8 +223,8 @@ Public Class SearchDatasetTests
         Dim f1 As Family = WriteFamily(c, "Ann", "Adams", #3/4/1995#, "P")
         Dim f2 As Family = WriteFamily(c, "Bea", "Brown", #3/4/1995#, "P")
         Dim counselor As Guid = Guid.NewGuid()
-        Execute("INSERT INTO StaffPerson (ID, FirstName, LastName) VALUES (@p0, 'Carol', 'Meyer')", counselor)
-        Execute("UPDATE BenefitFamily SET BFPC_ID = @p0 WHERE ID = @p1", counselor, f1.BFamId)
+        Sql("INSERT INTO StaffPerson (ID, FirstName, LastName) VALUES (@p0, 'Carol', 'Meyer')", counselor)
+        Sql("UPDATE BenefitFamily SET BFPC_ID = @p0 WHERE ID = @p1", counselor, f1.BFamId)
 
         Dim ds As New BFPCCaseloadSearchDataset
         Dim count As Integer = ds.Fill(c.FFLocalAgencyID, c.FFClinicID, False, Nothing, Nothing, Nothing, Nothing, "P", True, False, Nothing)
@@ -254,8 +242,8 @@ Public Class SearchDatasetTests
         For Each f As Family In {WriteFamily(c, "Ann", "Adams", #3/4/2021#), WriteFamily(c, "Bea", "Brown", #3/4/2021#)}
             Dim incomeFamily As Guid = Guid.NewGuid()
             units.Add(f.FFFamilyID * 10L)
-            Execute("INSERT INTO IncomeFamily (ID, BFam_ID, Description, EconomicUnitNr) VALUES (@p0, @p1, 'Unit', @p2)", incomeFamily, f.BFamId, units.Last())
-            Execute("INSERT INTO EBTUndistributedFood (ID, IncF_ID, Quantity) VALUES (@p0, @p1, 2)", Guid.NewGuid(), incomeFamily)
+            Sql("INSERT INTO IncomeFamily (ID, BFam_ID, Description, EconomicUnitNr) VALUES (@p0, @p1, 'Unit', @p2)", incomeFamily, f.BFamId, units.Last())
+            Sql("INSERT INTO EBTUndistributedFood (ID, IncF_ID, Quantity) VALUES (@p0, @p1, 2)", Guid.NewGuid(), incomeFamily)
         Next
 
         Dim ds As New BenefitsAvailableDataSet

@@ -24,18 +24,20 @@ Friend Module TestRows
     End Sub
 
     ''' <summary>
-    ''' The first value that sql returns, with @Id bound to id.
+    ''' Runs one statement with its values as @p0, @p1, ... and returns the first column of the
+    ''' first row, if any.
     ''' </summary>
-    Friend Function Scalar(ByVal sql As String, ByVal id As Guid) As Object
-        Dim connection As New SqlConnection(SqlServerFixture.ConnectionString)
-        Dim command As New SqlCommand(sql, connection)
-        command.Parameters.AddWithValue("@Id", id)
-        Try
-            connection.Open()
-            Return command.ExecuteScalar()
-        Finally
-            connection.Close()
-        End Try
+    Friend Function Sql(ByVal text As String, ByVal ParamArray values() As Object) As Object
+        Using connection As New SqlConnection(SqlServerFixture.ConnectionString)
+            Using command As SqlCommand = connection.CreateCommand
+                command.CommandText = text
+                For i As Integer = 0 To values.Length - 1
+                    command.Parameters.AddWithValue("@p" & i, If(values(i), DBNull.Value))
+                Next
+                connection.Open()
+                Return command.ExecuteScalar
+            End Using
+        End Using
     End Function
 
     ''' <summary>
