@@ -6,13 +6,10 @@ Public Module SqlFunctions
 
     Public Sub Register(ByVal connection As SqliteConnection)
         connection.CreateFunction("getdate", Function() Date.Now.ToString(TdsType.DateTimeFormat, CultureInfo.InvariantCulture))
-        connection.CreateFunction("getutcdate", Function() Date.UtcNow.ToString(TdsType.DateTimeFormat, CultureInfo.InvariantCulture))
         connection.CreateFunction("sysdatetimeoffset", Function() DateTimeOffset.Now.ToString(TdsType.DateTimeOffsetFormat, CultureInfo.InvariantCulture))
         connection.CreateFunction("newid", Function() Guid.NewGuid().ToString().ToUpperInvariant())
-        connection.CreateFunction("len", Function(text As String) If(text Is Nothing, CType(Nothing, Long?), text.TrimEnd().Length), True)
         connection.CreateFunction("todatetime", Function(value As Object) DateText(value, Function(v) TdsType.AsDate(v).ToString(TdsType.DateTimeFormat, CultureInfo.InvariantCulture)), True)
         connection.CreateFunction("todatetime2", Function(value As Object) DateText(value, Function(v) TdsType.AsDate(v).ToString("yyyy-MM-dd HH:mm:ss.fffffff", CultureInfo.InvariantCulture)), True)
-        connection.CreateFunction("todate", Function(value As Object) DateText(value, Function(v) TdsType.AsDate(v).Date.ToString(TdsType.DateTimeFormat, CultureInfo.InvariantCulture)), True)
         connection.CreateFunction("todatetimeoffset", Function(value As Object) DateText(value, Function(v) TdsType.AsDateTimeOffset(v).ToString(TdsType.DateTimeOffsetFormat, CultureInfo.InvariantCulture)), True)
         connection.CreateFunction("switchoffset", Function(value As Object, offset As String) DateText(value, Function(v) TdsType.AsDateTimeOffset(v).ToOffset(ParseOffset(offset)).ToString(TdsType.DateTimeOffsetFormat, CultureInfo.InvariantCulture)), True)
         connection.CreateFunction("xml_rows", Function(document As String, element As String) XmlRows(document, element), True)

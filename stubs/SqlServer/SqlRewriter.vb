@@ -201,8 +201,6 @@ Public Module SqlRewriter
                 Return "todatetime(" & value & ")"
             Case "datetime2"
                 Return "todatetime2(" & value & ")"
-            Case "date"
-                Return "todate(" & value & ")"
             Case "datetimeoffset"
                 Return "todatetimeoffset(" & value & ")"
             Case Else
