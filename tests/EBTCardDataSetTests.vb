@@ -8,11 +8,16 @@ Public Class EBTCardDataSetTests
     Private Shared ReadOnly random As New Random()
 
     ''' <summary>
-    ''' Writes a card with one card transaction, one issuance and one issued food; returns its
-    ''' card number.
+    ''' A new 19-digit card number that ends in 1.
     ''' </summary>
-    Private Shared Function InsertCard(ByVal cardId As Guid) As Decimal
-        Dim cardNr As Decimal = random.NextInt64(1000000000000000L, 9999999999999999L)
+    Private Shared Function NewCardNr() As Decimal
+        Return random.NextInt64(100000000000000000L, 900000000000000000L) * 10D + 1D
+    End Function
+
+    ''' <summary>
+    ''' Writes a card with one card transaction, one issuance and one issued food.
+    ''' </summary>
+    Private Shared Sub InsertCard(ByVal cardId As Guid, ByVal cardNr As Decimal)
         Dim issuanceId As Guid = Guid.NewGuid()
         Dim stfpId As Guid = Guid.NewGuid()
         Dim day As New DateTimeOffset(2024, 4, 2, 10, 0, 0, TimeSpan.FromHours(-5))
@@ -23,14 +28,14 @@ Public Class EBTCardDataSetTests
                         "OfflineLoadIn", False, "IssueDt", day)
         TestRows.Insert("EBTIssuedFood", "ID", Guid.NewGuid(), "EBTI_ID", issuanceId, "PCon_ID", Guid.NewGuid(), "DirectShipIn", False,
                         "InsertStfpID", stfpId, "InsertDt", Date.Now, "Quantity", 2.5D, "FirstUseDt", day, "LastUseDt", day.AddDays(30))
-        Return cardNr
-    End Function
+    End Sub
 
     <Fact>
     Public Sub FillEBTCardDataset_OneCard_ReadsThatCardAndItsRows()
         Dim cardId As Guid = Guid.NewGuid()
-        Dim cardNr As Decimal = InsertCard(cardId)
-        InsertCard(Guid.NewGuid())
+        Dim cardNr As Decimal = NewCardNr()
+        InsertCard(cardId, cardNr)
+        InsertCard(Guid.NewGuid(), cardNr + 1D)
 
         Dim ds As New EBTCardDataSet
         ds.FillEBTCardDataset(cardNr)
@@ -48,9 +53,11 @@ Public Class EBTCardDataSetTests
     Public Sub FillEBTCardDataset_TwoCards_ReadsBothCardsAndNoOther()
         Dim firstId As Guid = Guid.NewGuid()
         Dim secondId As Guid = Guid.NewGuid()
-        Dim firstNr As Decimal = InsertCard(firstId)
-        Dim secondNr As Decimal = InsertCard(secondId)
-        InsertCard(Guid.NewGuid())
+        Dim firstNr As Decimal = NewCardNr()
+        Dim secondNr As Decimal = NewCardNr()
+        InsertCard(firstId, firstNr)
+        InsertCard(secondId, secondNr)
+        InsertCard(Guid.NewGuid(), NewCardNr())
 
         Dim ds As New EBTCardDataSet
         ds.FillEBTCardDataset(firstNr, secondNr)
@@ -66,7 +73,7 @@ Public Class EBTCardDataSetTests
     <Fact>
     Public Sub SaveEBTCardDataSet_SendsNewChangedAndDeletedRows()
         Dim stfpId As Guid = Guid.NewGuid()
-        Dim cardNr As Decimal = random.NextInt64(1000000000000000L, 9999999999999999L)
+        Dim cardNr As Decimal = NewCardNr()
         Dim day As New DateTimeOffset(2024, 6, 1, 8, 0, 0, TimeSpan.Zero)
         Dim ds As New EBTCardDataSet
         Dim card As EBTCardDataSet.EBTCardRow = ds.EBTCard.AddEBTCardRow(Guid.NewGuid(), cardNr, Guid.NewGuid(), stfpId, Date.Now, stfpId, Date.Now)

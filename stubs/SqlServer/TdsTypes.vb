@@ -131,8 +131,8 @@ Public Class TdsType
 
     ''' <summary>
     ''' Reads a parameter value and returns it in the stand-in's SQLite storage form: Guid and
-    ''' dates as text, bit and integers as Long, decimal and float as Double, strings, bytes;
-    ''' DBNull for NULL.
+    ''' dates as text, bit, integers and scale-0 decimals as Long, other decimals and float as Double,
+    ''' strings, bytes; DBNull for NULL.
     ''' </summary>
     Public Function ReadValue(ByVal reader As PayloadReader) As Object
         Dim bytes As Byte()
@@ -178,6 +178,7 @@ Public Class TdsType
                 Return ((CLng(BitConverter.ToInt32(bytes, 0)) << 32) Or BitConverter.ToUInt32(bytes, 4)) / 10000.0
             Case &H6A
                 Dim magnitude As New BigInteger(bytes.Skip(1).Concat({CByte(0)}).ToArray())
+                If Scale = 0 AndAlso magnitude <= Long.MaxValue Then Return If(bytes(0) = 0, -CLng(magnitude), CLng(magnitude))
                 Dim value As Double = CDbl(CDec(magnitude) / CDec(Math.Pow(10, Scale)))
                 Return If(bytes(0) = 0, -value, value)
             Case &H6F
