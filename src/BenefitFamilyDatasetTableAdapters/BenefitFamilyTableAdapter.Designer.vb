@@ -274,7 +274,8 @@ Namespace BenefitFamilyDatasetTableAdapters
                 "InsertDt, InsertStfpID, InvestigatorCd, ModifyDt, ModifyStfpID, MotherEducationC"& _ 
                 "d, NeedInterpreterIn, OrganizationTypeCd, OutputLanguageCd, PreferredAppointment"& _ 
                 "DayCd, PreferredAppointmentTimeCd, PreferredStaffPerson, RefOrg_ID, ReferralOthe"& _ 
-                "r, ReferredToWICCd, SpokenLanguageCd FROM BenefitFamily WHERE (FFFamilyID = @FFF"& _ 
+                "r, ReferredToWICCd, SpokenLanguageCd, HomePhoneTypeIn, DoNotTextHomeIn, AltPhoneT"& _ 
+                "ypeIn, DoNotCallAlternateIn, DoNotTextAlternateIn FROM BenefitFamily WHERE (FFFamilyID = @FFF"& _ 
                 "amilyID)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@FFFamilyID", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, 0, 0, "FFFamilyID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
