@@ -490,7 +490,8 @@ Public Class ClinicServicesDataUtility
 
                 .CommandType = CommandType.Text
                 ' The check is True when either the first or the last requested number falls
-                ' inside an existing book of another participant in the same growing season.
+                ' inside an existing book of another participant in the same growing season,
+                ' or when the requested range contains the first number of such a book.
                 ' BETWEEN is inclusive: against an existing book 100-150, a request of 140-160
                 ' or 150-170 matches, while 151-170 does not.
                 .CommandText = String.Concat(
@@ -498,7 +499,8 @@ Public Class ClinicServicesDataUtility
                     "where Part_ID <> @Part_ID and ",
                     "FMGS_ID = @FMGS_ID and",
                     "((@FirstCheckNr between FirstCheckNr and LastCheckNr) or ",
-                    "(@LastCheckNr between FirstCheckNr and LastCheckNr))")
+                    "(@LastCheckNr between FirstCheckNr and LastCheckNr) or ",
+                    "(FirstCheckNr between @FirstCheckNr and @LastCheckNr))")
                 ' Books belonging to partId are excluded, so re-saving a participant's own
                 ' range never counts against them.
                 .Parameters.Add(New SqlParameter("@Part_ID", SqlDbType.UniqueIdentifier)).Value = partId
