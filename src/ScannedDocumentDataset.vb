@@ -332,15 +332,17 @@ Public Class ScannedDocumentDataset
     '<summary>Fill's the Dataset's scanned document, given the Biop Family's identifier</summary>
     Public Sub FillScannedDocument(ByVal id As System.Guid)
         ' Each call makes its own adapter, then closes the adapter's connection and disposes the
-        ' adapter after Fill returns.
+        ' adapter after Fill returns or throws.
         Dim scannedDocumentTA As New ScannedDocumentDatasetTableAdapters.ScannedDocumentTableAdapter
 
-        ' The adapter fills the ScannedDocument table with id as its parameter. The summary above
-        ' describes id as the family identifier.
-        scannedDocumentTA.Fill(ScannedDocument, id)
-
-        scannedDocumentTA.Connection.Close()
-        scannedDocumentTA.Dispose()
+        Try
+            ' The adapter fills the ScannedDocument table with id as its parameter. The summary above
+            ' describes id as the family identifier.
+            scannedDocumentTA.Fill(ScannedDocument, id)
+        Finally
+            scannedDocumentTA.Connection.Close()
+            scannedDocumentTA.Dispose()
+        End Try
     End Sub
     
     '''<summary>
