@@ -11,7 +11,7 @@ Public Class BenefitFamilyDatasetTests
     ''' and a certification snapshot.
     ''' </summary>
     Private Shared Function AddFamily(ByVal ds As BenefitFamilyDataset) As Guid
-        Dim familyId As Guid = CType(TestRows.AddRow(ds.BenefitFamily, "HomePhoneNr", "5550100").Item("ID"), Guid)
+        Dim familyId As Guid = CType(TestRows.AddRow(ds.BenefitFamily, "HomePhoneNr", "5550100", "FFFamilyID", New Random().Next(), "HomePhoneTypeIn", True).Item("ID"), Guid)
         TestRows.AddRow(ds.FamilyMember, "BFam_ID", familyId, "FirstName", "Ann", "LastName", "Lake")
         Dim childId As Object = TestRows.AddRow(ds.FamilyMember, "BFam_ID", familyId, "FirstName", "Ben", "LastName", "Lake")("ID")
         Dim incomeId As Object = TestRows.AddRow(ds.IncomeFamily, "BFam_ID", familyId, "Description", "Lake household")("ID")
@@ -73,6 +73,12 @@ Public Class BenefitFamilyDatasetTests
         TestRows.AddRow(ds.FamilyAddress, "BFam_ID", familyId, "City", "Dover")
         TestRows.AddRow(ds.FMCheckBookDetail, "FMCB_ID", ds.FMCheckBook(0).ID, "CheckNr", 502)
         ds.SaveBenefitFamilyDataset(True, True, True)
+        ' A family read by its FF family id and written back keeps every column, the phone flags too.
+        Dim familyTA As New BenefitFamilyDatasetTableAdapters.BenefitFamilyTableAdapter
+        Dim byFFFamilyId As New BenefitFamilyDataset.BenefitFamilyDataTable
+        familyTA.FillByFFFamilyId(byFFFamilyId, ds.BenefitFamily(0).FFFamilyID)
+        byFFFamilyId(0).SetModified()
+        familyTA.Update(byFFFamilyId)
 
         Dim again As New BenefitFamilyDataset
         again.FillBenefitFamilyDataset(familyId, True, True, True, snapshotId)
