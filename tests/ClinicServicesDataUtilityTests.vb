@@ -216,7 +216,7 @@ Public Class ClinicServicesDataUtilityTests
     End Sub
 
     <Fact>
-    Public Sub CheckForFMCoupons_BoundsAreInclusive_OwnBookNeverCounts()
+    Public Sub CheckForFMCoupons_BoundsAreInclusive_EnclosedBookCounts_OwnBookNeverCounts()
         Dim owner As Guid = Guid.NewGuid
         Dim other As Guid = Guid.NewGuid
         Dim season As Guid = Guid.NewGuid
@@ -226,6 +226,7 @@ Public Class ClinicServicesDataUtilityTests
         Assert.True(utility.CheckForFMCoupons(other, 140, 160, season))
         Assert.True(utility.CheckForFMCoupons(other, 150, 170, season))
         Assert.False(utility.CheckForFMCoupons(other, 151, 170, season))
+        Assert.True(utility.CheckForFMCoupons(other, 90, 160, season))
         Assert.False(utility.CheckForFMCoupons(owner, 140, 160, season))
     End Sub
 
