@@ -21,25 +21,25 @@ Partial Public Class BenefitFamilyDataset
     ''' Fills the four tables in turn, closing and disposing each adapter before the next one opens.
     ''' </summary>
     Public Sub FillStateRxDataset()
-        Dim adp As New StateRxTableAdapter
-        adp.Fill(Me.StateRx)
-        adp.Connection.Close()
-        adp.Dispose()
+        Dim stateRxTA As New StateRxTableAdapter
+        stateRxTA.Fill(Me.StateRx)
+        stateRxTA.Connection.Close()
+        stateRxTA.Dispose()
 
-        Dim adp2 As New SRxContentsTableAdapter
-        adp2.Fill(Me.SRxContents)
-        adp2.Connection.Close()
-        adp2.Dispose()
+        Dim sRxContentsTA As New SRxContentsTableAdapter
+        sRxContentsTA.Fill(Me.SRxContents)
+        sRxContentsTA.Connection.Close()
+        sRxContentsTA.Dispose()
 
-        Dim adp3 As New StateFITableAdapter
-        adp3.Fill(Me.StateFI)
-        adp3.Connection.Close()
-        adp3.Dispose()
+        Dim stateFITA As New StateFITableAdapter
+        stateFITA.Fill(Me.StateFI)
+        stateFITA.Connection.Close()
+        stateFITA.Dispose()
 
-        Dim adp4 As New SFIContentsTableAdapter
-        adp4.Fill(Me.SFIContents)
-        adp4.Connection.Close()
-        adp4.Dispose()
+        Dim sFIContentsTA As New SFIContentsTableAdapter
+        sFIContentsTA.Fill(Me.SFIContents)
+        sFIContentsTA.Connection.Close()
+        sFIContentsTA.Dispose()
 
     End Sub
 
@@ -52,52 +52,52 @@ Partial Public Class BenefitFamilyDataset
     ''' table by table so the links between tables hold at every step.
     ''' </summary>
     Public Sub SaveStateRxDataset()
-        Dim adp2 As New SRxContentsTableAdapter
-        Dim adp As New StateRxTableAdapter
-        Dim adp3 As New StateFITableAdapter
-        Dim adp4 As New SFIContentsTableAdapter
+        Dim sRxContentsTA As New SRxContentsTableAdapter
+        Dim stateRxTA As New StateRxTableAdapter
+        Dim stateFITA As New StateFITableAdapter
+        Dim sFIContentsTA As New SFIContentsTableAdapter
 
         Dim rows As Data.DataRow()
 
         ' Deleted rows go out contents-first, so SFIContents before StateFI and SRxContents before
         ' StateRx.
         rows = Me.SFIContents.Select(Nothing, Nothing, Data.DataViewRowState.Deleted)
-        adp4.Update(rows)
+        sFIContentsTA.Update(rows)
 
         rows = Me.StateFI.Select(Nothing, Nothing, Data.DataViewRowState.Deleted)
-        adp3.Update(rows)
+        stateFITA.Update(rows)
 
         rows = Me.SRxContents.Select(Nothing, Nothing, Data.DataViewRowState.Deleted)
-        adp2.Update(rows)
+        sRxContentsTA.Update(rows)
 
         rows = Me.StateRx.Select(Nothing, Nothing, Data.DataViewRowState.Deleted)
-        adp.Update(rows)
+        stateRxTA.Update(rows)
 
 
         ' Additions and changes go out table-first, so StateFI rows reach the database before
         ' SFIContents rows. Each adapter can close here because its deletions were already sent.
         rows = Me.StateFI.Select(Nothing, Nothing, Data.DataViewRowState.ModifiedCurrent Or Data.DataViewRowState.Added)
-        adp3.Update(rows)
-        adp3.Connection.Close()
-        adp3.Dispose()
-        adp3 = Nothing
+        stateFITA.Update(rows)
+        stateFITA.Connection.Close()
+        stateFITA.Dispose()
+        stateFITA = Nothing
 
         rows = Me.SFIContents.Select(Nothing, Nothing, Data.DataViewRowState.ModifiedCurrent Or Data.DataViewRowState.Added)
-        adp4.Update(rows)
-        adp4.Connection.Close()
-        adp4.Dispose()
+        sFIContentsTA.Update(rows)
+        sFIContentsTA.Connection.Close()
+        sFIContentsTA.Dispose()
 
         rows = Me.StateRx.Select(Nothing, Nothing, Data.DataViewRowState.ModifiedCurrent Or Data.DataViewRowState.Added)
-        adp.Update(rows)
-        adp.Connection.Close()
-        adp.Dispose()
-        adp = Nothing
+        stateRxTA.Update(rows)
+        stateRxTA.Connection.Close()
+        stateRxTA.Dispose()
+        stateRxTA = Nothing
 
         rows = Me.SRxContents.Select(Nothing, Nothing, Data.DataViewRowState.ModifiedCurrent Or Data.DataViewRowState.Added)
-        adp2.Update(rows)
-        adp2.Connection.Close()
-        adp2.Dispose()
-        adp2 = Nothing
+        sRxContentsTA.Update(rows)
+        sRxContentsTA.Connection.Close()
+        sRxContentsTA.Dispose()
+        sRxContentsTA = Nothing
     End Sub
 
 #End Region
