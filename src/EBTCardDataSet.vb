@@ -127,79 +127,79 @@ Partial Public Class EBTCardDataSet
         Dim uniqueIssuanceAdapter As EBTCardDataSetTableAdapters.EBTUniqueIssuanceTableAdapter = New EBTCardDataSetTableAdapters.EBTUniqueIssuanceTableAdapter
 
 
-        Dim deletedRows() As System.Data.DataRow
+        Dim rows() As System.Data.DataRow
 
         'keep tables in order of relationship
         ' (remove table dependency first) 
 
         'Delete
-        deletedRows = Me.EBTAdjustmentFood.Select(Nothing, Nothing, DataViewRowState.Deleted)
-        adjustmentFoodAdapter.Update(deletedRows)
+        rows = Me.EBTAdjustmentFood.Select(Nothing, Nothing, DataViewRowState.Deleted)
+        adjustmentFoodAdapter.Update(rows)
 
-        deletedRows = Me.EBTAdjustmentTransaction.Select(Nothing, Nothing, DataViewRowState.Deleted)
-        adjustmentTransactionAdapter.Update(deletedRows)
+        rows = Me.EBTAdjustmentTransaction.Select(Nothing, Nothing, DataViewRowState.Deleted)
+        adjustmentTransactionAdapter.Update(rows)
 
-        deletedRows = Me.EBTCardTransaction.Select(Nothing, Nothing, DataViewRowState.Deleted)
-        cardTransactionAdapter.Update(deletedRows)
+        rows = Me.EBTCardTransaction.Select(Nothing, Nothing, DataViewRowState.Deleted)
+        cardTransactionAdapter.Update(rows)
 
-        deletedRows = Me.EBTUniqueIssuance.Select(Nothing, Nothing, DataViewRowState.Deleted)
-        uniqueIssuanceAdapter.Update(deletedRows)
+        rows = Me.EBTUniqueIssuance.Select(Nothing, Nothing, DataViewRowState.Deleted)
+        uniqueIssuanceAdapter.Update(rows)
 
-        deletedRows = Me.EBTIssuedFood.Select(Nothing, Nothing, DataViewRowState.Deleted)
-        issuedFoodAdapter.Update(deletedRows)
+        rows = Me.EBTIssuedFood.Select(Nothing, Nothing, DataViewRowState.Deleted)
+        issuedFoodAdapter.Update(rows)
 
-        deletedRows = Me.EBTIssuance.Select(Nothing, Nothing, DataViewRowState.Deleted)
-        issuanceAdapter.Update(deletedRows)
+        rows = Me.EBTIssuance.Select(Nothing, Nothing, DataViewRowState.Deleted)
+        issuanceAdapter.Update(rows)
 
-        deletedRows = Me.EBTCard.Select(Nothing, Nothing, DataViewRowState.Deleted)
+        rows = Me.EBTCard.Select(Nothing, Nothing, DataViewRowState.Deleted)
         ' Update accepts each row it writes successfully, so deleted rows leave the table here.
         ' The later Added Or ModifiedCurrent passes therefore never see them, and calling this
         ' method a second time without new changes writes nothing.
-        cardAdapter.Update(deletedRows)
+        cardAdapter.Update(rows)
 
         'insert and update
-        deletedRows = Me.EBTCard.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
-        cardAdapter.Update(deletedRows)
+        rows = Me.EBTCard.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
+        cardAdapter.Update(rows)
         cardAdapter.Connection.Close()
         cardAdapter.Dispose()
         cardAdapter = Nothing
 
-        deletedRows = Me.EBTCardTransaction.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
-        cardTransactionAdapter.Update(deletedRows)
+        rows = Me.EBTCardTransaction.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
+        cardTransactionAdapter.Update(rows)
         cardTransactionAdapter.Connection.Close()
         cardTransactionAdapter.Dispose()
         cardTransactionAdapter = Nothing
 
         ' Adjustment transactions are written before adjustment foods, and issuances before issued
         ' foods and unique issuances, so each child follows the table it depends on.
-        deletedRows = Me.EBTAdjustmentTransaction.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
-        adjustmentTransactionAdapter.Update(deletedRows)
+        rows = Me.EBTAdjustmentTransaction.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
+        adjustmentTransactionAdapter.Update(rows)
         adjustmentTransactionAdapter.Connection.Close()
         adjustmentTransactionAdapter.Dispose()
         adjustmentTransactionAdapter = Nothing
 
-        deletedRows = Me.EBTAdjustmentFood.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
-        adjustmentFoodAdapter.Update(deletedRows)
+        rows = Me.EBTAdjustmentFood.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
+        adjustmentFoodAdapter.Update(rows)
         adjustmentFoodAdapter.Connection.Close()
         adjustmentFoodAdapter.Dispose()
         adjustmentFoodAdapter = Nothing
 
-        deletedRows = Me.EBTIssuance.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
-        issuanceAdapter.Update(deletedRows)
+        rows = Me.EBTIssuance.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
+        issuanceAdapter.Update(rows)
         issuanceAdapter.Connection.Close()
         issuanceAdapter.Dispose()
         issuanceAdapter = Nothing
 
-        deletedRows = Me.EBTIssuedFood.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
-        issuedFoodAdapter.Update(deletedRows)
+        rows = Me.EBTIssuedFood.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
+        issuedFoodAdapter.Update(rows)
         issuedFoodAdapter.Connection.Close()
         issuedFoodAdapter.Dispose()
         issuedFoodAdapter = Nothing
 
         ' The unique issuance table is written last among the issuance tables, after both
         ' issuances and issued foods are in place.
-        deletedRows = Me.EBTUniqueIssuance.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
-        uniqueIssuanceAdapter.Update(deletedRows)
+        rows = Me.EBTUniqueIssuance.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
+        uniqueIssuanceAdapter.Update(rows)
         uniqueIssuanceAdapter.Connection.Close()
         uniqueIssuanceAdapter.Dispose()
     End Sub
