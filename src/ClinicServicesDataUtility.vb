@@ -306,7 +306,7 @@ Public Class ClinicServicesDataUtility
                 If BFPCId.HasValue Then
                     .Parameters.Add(New SqlParameter( _
                                     "@BFPC_ID", SqlDbType.UniqueIdentifier, 1000, ParameterDirection.Input, _
-                                    True, CType(0, Byte), CType(0, Byte), Nothing, DataRowVersion.Current, CType(BFPCId.Value, Guid)))
+                                    True, CType(0, Byte), CType(0, Byte), Nothing, DataRowVersion.Current, BFPCId.Value))
                 Else
                     ' An explicit DBNull.Value is needed here: a parameter whose Value is
                     ' Nothing is not sent at all, so the procedure would fail or fall back to
@@ -419,7 +419,7 @@ Public Class ClinicServicesDataUtility
                 If stfpID.HasValue Then
                     .Parameters.Add(New SqlParameter( _
                                     "@stfp_id", SqlDbType.UniqueIdentifier, 1000, ParameterDirection.Input, _
-                                    True, CType(0, Byte), CType(0, Byte), Nothing, DataRowVersion.Current, CType(stfpID.Value, Guid)))
+                                    True, CType(0, Byte), CType(0, Byte), Nothing, DataRowVersion.Current, stfpID.Value))
                 Else
                     ' The same explicit DBNull.Value is used so a missing staff id reaches the
                     ' procedure as SQL NULL rather than leaving the parameter unsent.
