@@ -15,7 +15,7 @@ Partial Class BFPCAssignmentSearchDataset
                         ) As Integer
 
         Dim tableAdapter As New BFPCAssignmentSearchDatasetTableAdapters.BFPCAssigmentSearchTableAdapter
-        Dim returnValue As Integer = False
+        Dim returnValue As Integer = 0
         tableAdapter.Fill(Me.BFPCAssigmentSearch, FFLocalAgencyId, FFClinicId, soundex,
                        BFPCFirstName, BFPCLastName, category, BFPCNotAssigned, BFPCRecentlyAssigned, WICStatusCd, returnValue)
         ' Each call creates its own adapter, so its connection is closed and the adapter disposed
