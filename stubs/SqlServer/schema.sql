@@ -1658,7 +1658,7 @@ CREATE TABLE [Vendor] (
     [StoreName] VARCHAR(50)
 );
 
--- Schema additions for issue 7: the reference tables and columns that the search procedures read
+-- Schema additions: the reference tables and columns that the search procedures read
 -- (agency and clinic numbers, counselor names, farmers' market seasons).
 ALTER TABLE [Clinic] ADD [FFClinicID] INT;
 ALTER TABLE [Clinic] ADD [LA_ID] UNIQUEIDENTIFIER;
@@ -1679,7 +1679,7 @@ CREATE TABLE [FMGrowingSeason] (
     [Year] VARCHAR(4)
 );
 
--- Issue 8: tables that only stored procedures read (usp_GetIssuedFoodItems,
+-- Tables that only stored procedures read (usp_GetIssuedFoodItems,
 -- usp_WIC_Select_ProductContainer), shaped by the columns their adapters map.
 CREATE TABLE [ProductContainer] (
     [ID] UNIQUEIDENTIFIER PRIMARY KEY,
