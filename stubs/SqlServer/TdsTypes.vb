@@ -326,7 +326,7 @@ Public Class TdsType
                     End If
                     w.WriteByte(8)
                     w.WriteInt(days)
-                    w.WriteInt(CInt(CUInt(ticks)))
+                    w.WriteInt(CInt(ticks))
                 End If
             Case &H28
                 w.WriteByte(3)
