@@ -171,7 +171,7 @@ Public Class TdsSession
         env = New TokenWriter
         env.WriteByte(7)
         env.WriteByte(5)
-        env.WriteBytes(New Byte() {&H9, &H4, &HD0, &H0, &H34})
+        env.WriteBytes(TdsType.Collation)
         env.WriteByte(0)
         w.WriteEnvChange(env.ToArray())
 

@@ -17,7 +17,7 @@ Public Class TdsType
     Public Const DateTimeFormat As String = "yyyy-MM-dd HH:mm:ss.fff"
     Public Const DateTimeOffsetFormat As String = "yyyy-MM-dd HH:mm:ss.fffffffzzz"
 
-    Private Shared ReadOnly Collation As Byte() = {&H9, &H4, &HD0, &H0, &H34}
+    Friend Shared ReadOnly Collation As Byte() = {&H9, &H4, &HD0, &H0, &H34}
     Private Shared ReadOnly BaseDate As New DateTime(1900, 1, 1)
 
     Public Shared Function Make(ByVal type As Byte, ByVal maxLength As Integer, Optional ByVal precision As Integer = 0, Optional ByVal scale As Integer = 0) As TdsType
