@@ -144,7 +144,7 @@ Namespace BenefitFamilyDatasetTableAdapters
                 " Description = @Description, InsertStfpID = @InsertStfpID, InsertDt = @InsertDt, "& _ 
                 "ModifyStfpID = @ModifyStfpID, ModifyDt = @ModifyDt, ScannedDtTm = @ScannedDtTm, "& _ 
                 "Vend_ID = @Vend_ID, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         Part_ID = @Part_ID, FileEx"& _ 
-                "tension = @FileExtension, DocumentImage = @DocumentImage"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (ID"& _ 
+                "tension = @FileExtension, DocumentImage = ISNULL(@DocumentImage, DocumentImage)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (ID"& _ 
                 " = @Original_ID)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ID", Global.System.Data.SqlDbType.UniqueIdentifier, 16, Global.System.Data.ParameterDirection.Input, 0, 0, "ID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
