@@ -141,7 +141,7 @@ Namespace BenefitFamilyDatasetTableAdapters
                 "cription = @Description, InsertStfpID = @InsertStfpID, InsertDt = @InsertDt, Mod"& _ 
                 "ifyStfpID = @ModifyStfpID, ModifyDt = @ModifyDt, ScannedDtTm = @ScannedDtTm, BFa"& _ 
                 "m_ID = @BFam_ID, Part_ID = @Part_Id, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         FileExtension = @FileE"& _ 
-                "xtension, Vend_ID = @Vend_ID, DocumentImage = @DocumentImage"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (ID = @Original_ID"& _ 
+                "xtension, Vend_ID = @Vend_ID, DocumentImage = ISNULL(@DocumentImage, DocumentImage)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (ID = @Original_ID"& _ 
                 ")"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ID", Global.System.Data.SqlDbType.UniqueIdentifier, 16, Global.System.Data.ParameterDirection.Input, 0, 0, "ID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
