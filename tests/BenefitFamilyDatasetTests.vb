@@ -16,6 +16,7 @@ Public Class BenefitFamilyDatasetTests
         Dim childId As Object = TestRows.AddRow(ds.FamilyMember, "BFam_ID", familyId, "FirstName", "Ben", "LastName", "Lake")("ID")
         Dim incomeId As Object = TestRows.AddRow(ds.IncomeFamily, "BFam_ID", familyId, "Description", "Lake household")("ID")
         TestRows.AddRow(ds.FamilyAddress, "BFam_ID", familyId, "City", "Salem")
+        TestRows.AddRow(ds.ScannedDocument, "BFam_ID", familyId, "DocumentImage", New Byte() {1, 2, 3})
         Dim partId As Object = TestRows.AddRow(ds.Participant, "FMem_ID", childId, "SexCd", "M")("ID")
         TestRows.AddRow(ds.Anthro, "Part_ID", partId, "WeightLBS", 21.5D)
         TestRows.AddRow(ds.BloodWork, "Part_ID", partId, "Hemoglobin", 11.2D)
@@ -64,6 +65,7 @@ Public Class BenefitFamilyDatasetTests
         Assert.Equal(containerId, ds.SFIFoodItem.Single().PCon_ID)
 
         ds.BenefitFamily(0).HomePhoneNr = "5550199"
+        ds.ScannedDocument(0).Description = "Lease"
         ds.BloodWork(0).Hemoglobin = 12.4D
         ds.EBTCard(0).CardNr = 6012000000000002D
         ds.FamilyMember.First(Function(m) m.FirstName = "Ann").Delete()
@@ -86,6 +88,8 @@ Public Class BenefitFamilyDatasetTests
             TestRows.AssertSameRows(ds.Tables(name), again.Tables(name))
         Next
         Assert.Equal("5550199", again.BenefitFamily(0).HomePhoneNr)
+        ' The family fill reads no images; saving an edited document keeps its stored image.
+        Assert.Equal(New Byte() {1, 2, 3}, TestRows.Sql("SELECT DocumentImage FROM ScannedDocument WHERE ID = @p0", ds.ScannedDocument(0).ID))
         Assert.Equal(1, again.FamilyMember.Count)
         Assert.Equal(0, again.Anthro.Count)
         Assert.Equal(502, again.FMCheckBookDetail(0).CheckNr)
