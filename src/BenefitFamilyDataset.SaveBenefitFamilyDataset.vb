@@ -354,11 +354,6 @@ Partial Public Class BenefitFamilyDataset
         rows = Me.SignatureImage.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
         SignatureImageTA.Update(rows)
         SignatureImageTA.Connection.Close()
-        ' ScannedDocument is saved right after SignatureImage, before any participant table and
-        ' before ParticipantScannedDocument.
-        rows = Me.ScannedDocument.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
-        scannedDocumentTA.Update(rows)
-        scannedDocumentTA.Connection.Close()
         rows = Me.IncomeFamily.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
         incomeFamilyTA.Update(rows)
         incomeFamilyTA.Connection.Close()
@@ -379,6 +374,11 @@ Partial Public Class BenefitFamilyDataset
         rows = Me.Participant.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
         participantTA.Update(rows)
         participantTA.Connection.Close()
+        ' ScannedDocument is saved right after Participant, since a document may refer to a
+        ' participant (Part_ID), and before ParticipantScannedDocument.
+        rows = Me.ScannedDocument.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
+        scannedDocumentTA.Update(rows)
+        scannedDocumentTA.Connection.Close()
         ' The check book is saved before its details, mirroring the first pass.
         If isFarmersMarketState Then
             rows = Me.FMCheckBook.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
